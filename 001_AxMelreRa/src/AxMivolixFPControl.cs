@@ -16,6 +16,23 @@ namespace AxMelreRa
 
 	public partial class AxMivolixFPControl : AxHost
 	{
+		private MelreRa._MivolixFPControl ocx;
+
+		private AxMivolixFPControlEventMulticaster eventMulticaster;
+
+		private AxHost.ConnectionPointCookie cookie;
+
+		private __MivolixFPControl_FPErrorEventHandler a;
+
+		/// <summary>
+		/// The control's class id is in no file of the project; this GUID is a new one that stands
+		/// in for it.
+		/// </summary>
+		public AxMivolixFPControl() :
+				base("3f6f0f4e-9a51-4c57-8d0e-5b2a7c1e94d3")
+		{
+		}
+
 		/// <summary>
 		/// Hidden stops the Windows Forms designer from saving this property into generated form
 		/// code, so the designer never needs to call the getter to persist it. DispId gives the

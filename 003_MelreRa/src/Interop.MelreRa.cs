@@ -16,6 +16,17 @@ namespace MelreRa
 
     #endregion
 
+    #region "__MivolixFPControl_Event Interface"
+
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden), ComEventInterface(typeof(__MivolixFPControl), typeof(__MivolixFPControl_EventProvider))]
+    public interface __MivolixFPControl_Event
+    {
+        void add_FPError(__MivolixFPControl_FPErrorEventHandler handler);
+        void remove_FPError(__MivolixFPControl_FPErrorEventHandler handler);
+    }
+
+    #endregion
+
     #region "__MivolixFPControl Event Handlers"
 
     [ComVisible(false)]
@@ -54,6 +65,15 @@ namespace MelreRa
         [DispId(1610809355)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Reset();
+    }
+
+    #endregion
+
+    #region "ejFileClass Interface"
+
+    [ComImport, Guid("F39A7729-727A-4BF5-8E28-4200BCBE7FCF"), CoClass(typeof(ejFileClassClass))]
+    public interface ejFileClass : _ejFileClass
+    {
     }
 
     #endregion

@@ -9,6 +9,680 @@ namespace MelreRa
     [ComImport]
     public interface _MivolixFPControl
     {
+        [DispId(1745034178)]
+        string LastNaturaTXSymbol { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034178)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034179)]
+        string LastNaturaDesc { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034179)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034180)]
+        string LastNaturaPrintSymbol { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034180)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034181)]
+        short LastNumNatura { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034181)] get; }
+        [DispId(1745034182)]
+        float LastAliquota9 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034182)] get; }
+        [DispId(1745034183)]
+        float LastAliquota8 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034183)] get; }
+        [DispId(1745034184)]
+        float LastAliquota7 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034184)] get; }
+        [DispId(1745034185)]
+        float LastAliquota6 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034185)] get; }
+        [DispId(1745034186)]
+        float LastAliquota5 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034186)] get; }
+        [DispId(1745034187)]
+        float LastAliquota4 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034187)] get; }
+        [DispId(1745034188)]
+        float LastAliquota3 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034188)] get; }
+        [DispId(1745034189)]
+        float LastAliquota2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034189)] get; }
+        [DispId(1745034190)]
+        float LastAliquota1 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034190)] get; }
+        [DispId(1745034191)]
+        bool LastVentilazione { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034191)] get; }
+        [DispId(1745034192)]
+        string FramePrefix { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034192)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034192)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745034193)]
+        string LastSpare { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034193)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034194)]
+        short LastRTTrainingDemoSimulationMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034194)] get; }
+        [DispId(1745034195)]
+        short LastRTSDFileSystemVersionNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034195)] get; }
+        [DispId(1745034196)]
+        short LastRTFirmwareBuildNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034196)] get; }
+        [DispId(1745034197)]
+        DateTime LastRTDateCAAECertificateExpiration { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034197)] get; }
+        [DispId(1745034198)]
+        DateTime LastRTDateDeviceCertificateExpiration { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034198)] get; }
+        [DispId(1745034199)]
+        short LastRTNumberOfRejectedFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034199)] get; }
+        [DispId(1745034200)]
+        short LastRTNumberOfOldFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034200)] get; }
+        [DispId(1745034201)]
+        short LastRTNumberOfCurrentFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034201)] get; }
+        [DispId(1745034202)]
+        bool LastRTNonWorkingPeriod { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034202)] get; }
+        [DispId(1745034203)]
+        bool LastRTDayOpened { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034203)] get; }
+        [DispId(1745034204)]
+        short LastRTSubState { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034204)] get; }
+        [DispId(1745034205)]
+        short LastRTMainState { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034205)] get; }
+        [DispId(1745034206)]
+        string LastRTDeviceType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034206)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034207)]
+        string LastDDNOptions { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034207)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034208)]
+        short LastDDNSuffix { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034208)] get; }
+        [DispId(1745034209)]
+        short LastDDNPrefix { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034209)] get; }
+        [DispId(1745034210)]
+        string LastDDNProgramName { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034210)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034211)]
+        bool LastReceiptJSONEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034211)] get; }
+        [DispId(1745034212)]
+        string LastBackgroundProgramScriptName { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034212)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034213)]
+        bool LastBackgroundProgramEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034213)] get; }
+        [DispId(1745034214)]
+        bool LastWebApplicationEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034214)] get; }
+        [DispId(1745034215)]
+        bool LastFPMateUpdateEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034215)] get; }
+        [DispId(1745034216)]
+        string LastGraphicParametersAll { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034216)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034217)]
+        short LastLogoIndex { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034217)] get; }
+        [DispId(1745034218)]
+        MelreRa.enum_EPS_GRAPHIC_FILE_MODE LastGraphicFileMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034218)] get; }
+        [DispId(1745034219)]
+        bool LastUSBPenDriveEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034219)] get; }
+        [DispId(1745034220)]
+        bool LastSambaEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034220)] get; }
+        [DispId(1745034221)]
+        string LastPHPScriptName { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034221)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034222)]
+        MelreRa.enum_EPS_PHP_SCRIPT_TYPE LastPHPScriptType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034222)] get; }
+        [DispId(1745034223)]
+        bool LastPHPEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034223)] get; }
+        [DispId(1745034224)]
+        string LastWebSocketEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034224)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034225)]
+        string LastWebServerSSLEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034225)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034226)]
+        string LastWebServerPassword { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034226)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034227)]
+        string LastWebServerUserID { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034227)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034228)]
+        string LastIntelligentParameterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034228)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034229)]
+        short LastIntelligentIndex { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034229)] get; }
+        [DispId(1745034230)]
+        short LastIntelligentCategory { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034230)] get; }
+        [DispId(1745034231)]
+        string callingProcessName { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034231)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034231)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745034232)]
+        string LastReceiptImageParameterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034232)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034233)]
+        short LastReceiptImageParameter { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034233)] get; }
+        [DispId(1745034234)]
+        string LastScoSicuroParameterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034234)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034235)]
+        short LastScoSicuroParameter { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034235)] get; }
+        [DispId(1745034236)]
+        string LastEmailParameterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034236)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034237)]
+        short LastEmailParameter { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034237)] get; }
+        [DispId(1745034238)]
+        string LastLanParameterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034238)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034239)]
+        short LastIpVersion { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034239)] get; }
+        [DispId(1745034240)]
+        short LastLanParameter { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034240)] get; }
+        [DispId(1745034241)]
+        string LastRxFrameInDirectIoMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034241)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034242)]
+        string LastConfigAndStatus { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034242)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034243)]
+        string LastIndex { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034243)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034244)]
+        string LastParameter { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034244)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034245)]
+        string LastCountryDependentField { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034245)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034246)]
+        string LastCustomizationCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034246)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034247)]
+        string LastConfigurationCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034247)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034248)]
+        string LastFiscalEngineVersion { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034248)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034249)]
+        string LastKernelVersion { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034249)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034250)]
+        string LastEjFontCodePage { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034250)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034251)]
+        string LastPrFontCodePage { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034251)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034252)]
+        string LastPrinterCountry { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034252)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034253)]
+        string LastPrinterVersion { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034253)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034254)]
+        string LastPrinterModel { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034254)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034255)]
+        decimal LastTotalVatAmount { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034255)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034256)]
+        decimal LastTotalGrossAmount { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034256)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034257)]
+        decimal LastTotalAmountRead { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034257)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034258)]
+        int LastTotalItemRead { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034258)] get; }
+        [DispId(1745034259)]
+        decimal LastTotalDiscountSubtotal { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034259)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034260)]
+        decimal LastTotalDiscountDep { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034260)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034261)]
+        int LastWeightFromScale { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034261)] get; }
+        [DispId(1745034262)]
+        decimal LastAmountFromScale { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034262)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034263)]
+        int LastTotalDocumentClassIII { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034263)] get; }
+        [DispId(1745034264)]
+        int LastTotalDocumentClassI { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034264)] get; }
+        [DispId(1745034265)]
+        int LastInvoiceEndNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034265)] get; }
+        [DispId(1745034266)]
+        int LastInvoiceStartNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034266)] get; }
+        [DispId(1745034267)]
+        string LastRxDataInClientServerMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034267)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034268)]
+        short LastNCategoryPLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034268)] get; }
+        [DispId(1745034269)]
+        double LastForeignCurrencyChangeRate { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034269)] get; }
+        [DispId(1745034270)]
+        string LastForeignCurrencyDescription { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034270)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034271)]
+        short LastForeignCurrencyCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034271)] get; }
+        [DispId(1745034272)]
+        bool OEMStringConversion { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034272)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034272)] [param: In] set; }
+        [DispId(1745034273)]
+        string LastReportData { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034273)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034274)]
+        string LastFMData { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034274)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034275)]
+        System.DateTime LastTimeStamp { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034275)] get; }
+        [DispId(1745034276)]
+        short LastEJRowNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034276)] get; }
+        [DispId(1745034277)]
+        short LastOperationType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034277)] get; }
+        [DispId(1745034278)]
+        short LastRowFont { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034278)] get; }
+        [DispId(1745034279)]
+        short LastDocType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034279)] get; }
+        [DispId(1745034280)]
+        short LastTicketNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034280)] get; }
+        [DispId(1745034281)]
+        short LastZReportNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034281)] get; }
+        [DispId(1745034282)]
+        short LastSec { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034282)] get; }
+        [DispId(1745034283)]
+        string LastAREAID { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034283)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034284)]
+        string LastAPPROVAL { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034284)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034285)]
+        string LastFSN { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034285)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034286)]
+        string LastTrailerLineDescription { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034286)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034287)]
+        short LastTrailerLineNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034287)] get; }
+        [DispId(1745034288)]
+        bool LastFiscalDocDefaultPrintFiscalDoc { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034288)] get; }
+        [DispId(1745034289)]
+        bool LastFiscalDocPrintHeader { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034289)] get; }
+        [DispId(1745034290)]
+        short LastFiscalDocNumberOfHeaderLines { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034290)] get; }
+        [DispId(1745034291)]
+        short LastFiscalDocNumberOfLines { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034291)] get; }
+        [DispId(1745034292)]
+        short LastFiscalDocNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034292)] get; }
+        [DispId(1745034293)]
+        string LastMemoryDump { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034293)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034294)]
+        short LastMemoryDumpBytesToRead { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034294)] get; }
+        [DispId(1745034295)]
+        string LastMemoryDumpHexInitAddressToRead { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034295)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034296)]
+        MelreRa.enum_EPS_MEMORY_DUMP LastMemoryDumpType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034296)] get; }
+        [DispId(1745034297)]
+        int LastMaintenanceCounterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034297)] get; }
+        [DispId(1745034298)]
+        MelreRa.enum_EPS_MAINTENANCE_COUNTER LastMaintenanceCounterType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034298)] get; }
+        [DispId(1745034299)]
+        bool LastMaintenanceCounterReset { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034299)] get; }
+        [DispId(1745034300)]
+        int INVALID_SOCKET { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034300)] get; }
+        [DispId(1745034301)]
+        DateTime LastDatePeriodicalCheck { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034301)] get; }
+        [DispId(1745034302)]
+        decimal LastTotImp2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034302)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034303)]
+        short LastTotOp2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034303)] get; }
+        [DispId(1745034304)]
+        decimal LastTotImp1 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034304)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034305)]
+        short LastTotOp1 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034305)] get; }
+        [DispId(1745034306)]
+        short LastPS2Fun { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034306)] get; }
+        [DispId(1745034307)]
+        short LastPS2Key { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034307)] get; }
+        [DispId(1745034308)]
+        short TCPConnTimeOut { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034308)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034308)] [param: In] set; }
+        [DispId(1745034309)]
+        short RemotePrinterTCPPortNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034309)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034309)] [param: In] set; }
+        [DispId(1745034310)]
+        string RemotePrinterIPAddress { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034310)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034310)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745034311)]
+        MelreRa.enumEPS_COMM_MODALITY COMM_Modality { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034311)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034311)] [param: In] set; }
+        [DispId(1745034312)]
+        MelreRa.enumEPS_OPERATING_MODE OPERATING_Mode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034312)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034312)] [param: In] set; }
+        [DispId(1745034313)]
+        short LastCodPLUPromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034313)] get; }
+        [DispId(1745034314)]
+        short LastNRepPromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034314)] get; }
+        [DispId(1745034315)]
+        decimal LastPricePromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034315)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034316)]
+        string LastDescPromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034316)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034317)]
+        string LastBarcodePromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034317)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034318)]
+        short LastCodKeyPromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034318)] get; }
+        [DispId(1745034319)]
+        MelreRa.enumEPS_PROMO_TYPE LastTypePromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034319)] get; }
+        [DispId(1745034320)]
+        short LastNumPromo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034320)] get; }
+        [DispId(1745034321)]
+        decimal LastTotAmountPLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034321)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034322)]
+        double LastTotItemPLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034322)] get; }
+        [DispId(1745034323)]
+        decimal LastSubRim { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034323)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034324)]
+        MelreRa.enumSubRim LastTipoRichiestaSubTotal { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034324)] get; }
+        [DispId(1745034325)]
+        short LastNKey { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034325)] get; }
+        [DispId(1745034326)]
+        string LastBarcodePLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034326)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034327)]
+        short LastNRepPLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034327)] get; }
+        [DispId(1745034328)]
+        decimal LastPrice3PLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034328)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034329)]
+        decimal LastPrice2PLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034329)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034330)]
+        decimal LastPrice1PLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034330)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034331)]
+        string LastDescPLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034331)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034332)]
+        short LastCodPLU { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034332)] get; }
+        [DispId(1745034333)]
+        bool LastIsPaymentLightGlobal { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034333)] get; }
+        [DispId(1745034334)]
+        short LastDGFESize { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034334)] get; }
+        [DispId(1745034335)]
+        short LastDGFENum { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034335)] get; }
+        [DispId(1745034336)]
+        short LastDGFEUtil { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034336)] get; }
+        [DispId(1745034337)]
+        short LastDGFEState { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034337)] get; }
+        [DispId(1745034338)]
+        int LastNumAzzeramenti { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034338)] get; }
+        [DispId(1745034339)]
+        decimal LastGranTotale { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034339)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034340)]
+        short LastGrandTotalCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034340)] get; }
+        [DispId(1745034341)]
+        decimal LastGranTotaleNoteDiCredito { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034341)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034342)]
+        decimal LastImportoContanteDesc { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034342)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034343)]
+        string ExtendedLicenseProgramming { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034343)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034343)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745034344)]
+        string ExtendedLicenseTicketing { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034344)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034344)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745034345)]
+        string ExtendedLicenseGraphic { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034345)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034345)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745034346)]
+        short LastTimeoutACK { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034346)] get; }
+        [DispId(1745034347)]
+        short LastTimeoutOP { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034347)] get; }
+        [DispId(1745034348)]
+        short TimeoutACK { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034348)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034348)] [param: In] set; }
+        [DispId(1745034349)]
+        short TimeoutOP { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034349)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034349)] [param: In] set; }
+        [DispId(1745034350)]
+        bool OCXBusy { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034350)] get; }
+        [DispId(1745034351)]
+        short Revision { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034351)] get; }
+        [DispId(1745034352)]
+        short Minor { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034352)] get; }
+        [DispId(1745034353)]
+        short Major { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034353)] get; }
+        [DispId(1745034354)]
+        bool Retry { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034354)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034354)] [param: In] set; }
+        [DispId(1745034355)]
+        string LastDGFE { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034355)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034356)]
+        int LastNR { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034356)] get; }
+        [DispId(1745034357)]
+        int LastNS { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034357)] get; }
+        [DispId(1745034358)]
+        string LastState { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034358)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034359)]
+        string LastMFsw { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034359)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034360)]
+        string LastCPUsw { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034360)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034361)]
+        bool LastTotAC { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034361)] get; }
+        [DispId(1745034362)]
+        double LastTotalePezziRepartoLetti { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034362)] get; }
+        [DispId(1745034363)]
+        decimal LastImponibileLetto { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034363)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034364)]
+        int LastTotaleConteggiLetti { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034364)] get; }
+        [DispId(1745034365)]
+        decimal LastTotaleImportiLetti { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034365)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034366)]
+        int LastTotalePezziLetti { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034366)] get; }
+        [DispId(1745034367)]
+        short LastDatoLetto { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034367)] get; }
+        [DispId(1745034368)]
+        short LastParametroDaLeggere { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034368)] get; }
+        [DispId(1745034369)]
+        int LastNum { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034369)] get; }
+        [DispId(1745034370)]
+        short LastDescrSuffPrefNumFatturePos { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034370)] get; }
+        [DispId(1745034371)]
+        string LastDescrSuffPrefNumFatture { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034371)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034372)]
+        string LastDescEsenzione { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034372)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034373)]
+        bool LastStampaIntestazione { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034373)] get; }
+        [DispId(1745034374)]
+        short LastNRigheBiancheFatt { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034374)] get; }
+        [DispId(1745034375)]
+        short LastNRigheFatt { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034375)] get; }
+        [DispId(1745034376)]
+        short LastNumFatt { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034376)] get; }
+        [DispId(1745034377)]
+        string LastDescContante { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034377)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034378)]
+        short LastNContanteDesc { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034378)] get; }
+        [DispId(1745034379)]
+        string LastMatrFiscExtended { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034379)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034380)]
+        string LastOEM { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034380)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034381)]
+        string LastModel { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034381)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034382)]
+        int LastMatrFisc { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034382)] get; }
+        [DispId(1745034383)]
+        short LastTipoRiga { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034383)] get; }
+        [DispId(1745034384)]
+        short LastTipoStampa { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034384)] get; }
+        [DispId(1745034385)]
+        string LastDescrMessage { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034385)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034386)]
+        string LastDescrRigaIntestazione { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034386)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034387)]
+        short LastNumRiga { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034387)] get; }
+        [DispId(1745034388)]
+        short LastConf { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034388)] get; }
+        [DispId(1745034389)]
+        short LastNumConf { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034389)] get; }
+        [DispId(1745034390)]
+        short LastFlag { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034390)] get; }
+        [DispId(1745034391)]
+        short LastNumFlag { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034391)] get; }
+        [DispId(1745034392)]
+        float LastPerOpr { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034392)] get; }
+        [DispId(1745034393)]
+        short LastCodOprSegr { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034393)] get; }
+        [DispId(1745034394)]
+        string LastDescOpr { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034394)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034395)]
+        short LastNumeroOperatore { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034395)] get; }
+        [DispId(1745034396)]
+        double LastValoreValuta { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034396)] get; }
+        [DispId(1745034397)]
+        string LastDescValuta { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034397)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745034398)]
+        decimal LastValoreTicket { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034398)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745034980)]
+        string ExtendedLicenseRT { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034980)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745034980)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745035123)]
+        string LastCAAECertificateURL { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035123)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035124)]
+        string LastInterventionDescription { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035124)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035125)]
+        string LastTaxAuthorityServiceCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035125)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035126)]
+        string LastRetailerTaxCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035126)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035127)]
+        string LastLabTaxCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035127)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035128)]
+        string LastAuthorisedTechCF { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035128)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035129)]
+        bool LastInterventionOperationFlag { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035129)] get; }
+        [DispId(1745035130)]
+        short LastNumSequenceRecord { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035130)] get; }
+        [DispId(1745035131)]
+        short LastNumIndexInterventionFunction { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035131)] get; }
+        [DispId(1745035132)]
+        System.DateTime LastZReportTaxAuthorityReplyDate { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035132)] get; }
+        [DispId(1745035133)]
+        string LastZReportTaxAuthorityOperationID { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035133)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035134)]
+        System.DateTime LastZReportPrinterDate { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035134)] get; }
+        [DispId(1745035135)]
+        string LastZReportSearchResultCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035135)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035136)]
+        System.DateTime LastLatestZReportDate { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035136)] get; }
+        [DispId(1745035137)]
+        short LastLatestZReportMin { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035137)] get; }
+        [DispId(1745035138)]
+        short LastLatestZReportHour { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035138)] get; }
+        [DispId(1745035139)]
+        short LastLatestZReportYear { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035139)] get; }
+        [DispId(1745035140)]
+        short LastLatestZReportMonth { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035140)] get; }
+        [DispId(1745035141)]
+        short LastLatestZReportDay { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035141)] get; }
+        [DispId(1745035142)]
+        short LastLatestZReportNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035142)] get; }
+        [DispId(1745035143)]
+        bool LastPrintX01FinancialReport { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035143)] get; }
+        [DispId(1745035144)]
+        bool LastAutoZReportEnabled { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035144)] get; }
+        [DispId(1745035145)]
+        string LastDocumentRefundVoidStatus { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035145)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035146)]
+        bool LastForcedPaperWidth58 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035146)] get; }
+        [DispId(1745035147)]
+        short LastRTNumberOfArchivedRejectedFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035147)] get; }
+        [DispId(1745035148)]
+        string LastRTFirmwareUpdateResult { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035148)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035313)]
+        short LastAutoZReportMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035313)] get; }
+        [DispId(1745035314)]
+        short LastPersonalisedOffsetMultiple { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035314)] get; }
+        [DispId(1745035315)]
+        string LastDepartmentOffsetMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035315)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035316)]
+        string LastFirmwareURL { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035316)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035317)]
+        short LastFirmwareURLFileType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035317)] get; }
+        [DispId(1745035318)]
+        short LastWebSocketMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035318)] get; }
+        [DispId(1745035319)]
+        short LastWebServerSSLMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035319)] get; }
+        [DispId(1745035320)]
+        decimal LastGranTotaleDocDiAnnullo { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035320)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035321)]
+        decimal LastGranTotaleDocDiReso { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035321)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035322)]
+        int LastDiskPartitionINodesFree { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035322)] get; }
+        [DispId(1745035323)]
+        int LastDiskPartitionINodesUsed { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035323)] get; }
+        [DispId(1745035324)]
+        int LastDiskPartitionBytesFree { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035324)] get; }
+        [DispId(1745035325)]
+        int LastDiskPartitionBytesUsed { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035325)] get; }
+        [DispId(1745035326)]
+        string LastEFTPOSOutcome { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035326)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035327)]
+        string LastNotUsed { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035327)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035328)]
+        string LastRxDataInDirectIoMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035328)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035329)]
+        string LastRxCommandInDirectIoMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035329)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035662)]
+        string LastDescLotteryMessageLine { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035662)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035663)]
+        short LastPrintMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035663)] get; }
+        [DispId(1745035664)]
+        string LastTaxAuthorityReplyID { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035664)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035665)]
+        string LastTaxAuthorityErrorCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035665)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035666)]
+        string LastResult { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035666)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035667)]
+        short LastFiscalDocumentNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035667)] get; }
+        [DispId(1745035668)]
+        string ExtendedRTLicense { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035668)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035668)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745035669)]
+        string ExtendedTicketingLicense { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035669)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035669)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745035670)]
+        short LastVentilazioneMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035670)] get; }
+        [DispId(1745035671)]
+        string LastAccessControlParameterValue { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035671)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035672)]
+        short LastAccessControlIndex { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035672)] get; }
+        [DispId(1745035673)]
+        short LastVentVatColumnPrintMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035673)] get; }
+        [DispId(1745035674)]
+        string LastATECOCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035674)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035675)]
+        short LastATECOIndex { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035675)] get; }
+        [DispId(1745035676)]
+        short LastWebAppMemType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035676)] get; }
+        [DispId(1745035677)]
+        short LastTimeout { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035677)] get; }
+        [DispId(1745035678)]
+        int LastPOS_TCPPortNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035678)] get; }
+        [DispId(1745035679)]
+        string LastPOS_IPaddress { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035679)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035680)]
+        short LastCommunicationInterface { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035680)] get; }
+        [DispId(1745035681)]
+        int LastPOS_TerminalID { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035681)] get; }
+        [DispId(1745035682)]
+        short LastNumberOfCopies { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035682)] get; }
+        [DispId(1745035683)]
+        short LastPrintDevice { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035683)] get; }
+        [DispId(1745035684)]
+        short LastActivationDeactivationMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035684)] get; }
+        [DispId(1745035685)]
+        short LastDepartmentMode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035685)] get; }
+        [DispId(1745035686)]
+        short LastSalesType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035686)] get; }
+        [DispId(1745035687)]
+        string LastRTMatrFisc { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035687)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035688)]
+        string ExtendedProgrammingLicense { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035688)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035688)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745035689)]
+        short LastRTRecoverCertificateCondition { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035689)] get; }
+        [DispId(1745035690)]
+        short LastRTOutOfServiceCondition { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035690)] get; }
+        [DispId(1745035691)]
+        string ExtendedGraphicLicense { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035691)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035691)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745035692)]
+        short LastNumberOfRejectedLotteryDocuments { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035692)] get; }
+        [DispId(1745035693)]
+        short LastNumberOfAcceptedLotteryDocuments { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035693)] get; }
+        [DispId(1745035694)]
+        short LastNumberOfCurrentLotteryDocuments { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035694)] get; }
+        [DispId(1745035695)]
+        short LastNumberOfQueuedLotteryDocuments { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035695)] get; }
+        [DispId(1745035696)]
+        short LastNumberOfRejectedLotteryFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035696)] get; }
+        [DispId(1745035697)]
+        short LastNumberOfOldLotteryFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035697)] get; }
+        [DispId(1745035698)]
+        short LastNumberOfCurrentLotteryFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035698)] get; }
+        [DispId(1745035699)]
+        string LastRequestType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035699)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035700)]
+        string LastTillId { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035700)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035909)]
+        string LastUUIDOrPassphrase { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035909)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035910)]
+        int LastResultCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035910)] get; }
+        [DispId(1745035911)]
+        decimal LastSDFirmwareSize { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035911)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035912)]
+        string LastSDFirmwareFilename { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035912)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035913)]
+        short LastCurrentFirmwareBuildNumber { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035913)] get; }
+        [DispId(1745035914)]
+        string LastCurrentFirmwareVersion { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035914)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035915)]
+        short LastFirmwareRegistrationStatus { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035915)] get; }
+        [DispId(1745035916)]
+        short LastSubIndex { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035916)] get; }
+        [DispId(1745035917)]
+        string LastFirmwareRegistrationKey { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035917)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035918)]
+        string LastURLPassword { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035918)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035919)]
+        string LastURLUsername { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035919)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035920)]
+        string LastURL { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035920)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035921)]
+        string LastDeviceCertificateURL { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035921)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035922)]
+        MelreRa.enum_EPS_DOC_EMISSION_VALIDITY LastDocumentEmissionValidity { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035922)] get; }
+        [DispId(1745035923)]
+        MelreRa.enum_EPS_DOC_EMISSION_TYPES LastDocumentEmissionTypes { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035923)] get; }
+        [DispId(1745035924)]
+        string LastCustomerID { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035924)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035925)]
+        MelreRa.enum_EPS_EREC_CUSTOMER_ID_TYPE LastCustomerIDType { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035925)] get; }
+        [DispId(1745035926)]
+        string LastPOS_ReplyString { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035926)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035927)]
+        short LastPOS_ActionCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035927)] get; }
+        [DispId(1745035928)]
+        string LastPOS_FailureDescription { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035928)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035929)]
+        decimal LastPOS_HostDailyTotal { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035929)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035930)]
+        decimal LastPOS_TerminalDailyTotal { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035930)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035931)]
+        short LastPOS_TransactionResult { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035931)] get; }
+        [DispId(1745035932)]
+        string LastPOS_MessageCode { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035932)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+        [DispId(1745035933)]
+        decimal LastDiskPartitionINodesFree2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035933)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035934)]
+        decimal LastDiskPartitionINodesUsed2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035934)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035935)]
+        decimal LastDiskPartitionBytesFree2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035935)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035936)]
+        decimal LastDiskPartitionBytesUsed2 { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035936)] [return: MarshalAs(UnmanagedType.Currency)] get; }
+        [DispId(1745035937)]
+        short LastNumberOfRejectedEReceiptFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035937)] get; }
+        [DispId(1745035938)]
+        short LastNumberOfOldEReceiptFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035938)] get; }
+        [DispId(1745035939)]
+        short LastNumberOfCurrentEReceiptFiles { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035939)] get; }
+        [DispId(1745035940)]
+        string ExtendedFWRegLicense { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035940)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035940)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(1745035941)]
+        string ExtendedLicenseFWReg { [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035941)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall), DispId(1745035941)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1610816866)]
         [return: MarshalAs(UnmanagedType.BStr)]
         string GetLastErrorDescription([In] short ErrorLevel, [In] int ErrorCode);
@@ -942,7 +1616,7 @@ namespace MelreRa
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1610818180)]
         short readLotteryMessage([In] short Index, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Spare);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1610818383)]
-        short authorizeSales([In] short OperatorCode, [In, MarshalAs(UnmanagedType.Currency)] decimal Amount, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Description32, [In] enumPAYMENT_TYPE TypePayment = enumPAYMENT_TYPE.PAY_CC, [In, Optional, DefaultParameterValue((short)1)] short IndexPayment, [In] enumEPS_ALIGNLIGHT TextAlignment = enumEPS_ALIGNLIGHT.EPS_ALIGN_SX, [Optional, DefaultParameterValue(""), In, MarshalAs(UnmanagedType.BStr)] string Spare);
+        short authorizeSales([In] short OperatorCode, [In, MarshalAs(UnmanagedType.Currency)] decimal Amount, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Description32, [In, Optional, DefaultParameterValue(enumPAYMENT_TYPE.PAY_CC)] enumPAYMENT_TYPE TypePayment, [In, Optional, DefaultParameterValue((short)1)] short IndexPayment, [In, Optional, DefaultParameterValue(enumEPS_ALIGNLIGHT.EPS_ALIGN_SX)] enumEPS_ALIGNLIGHT TextAlignment, [Optional, DefaultParameterValue(""), In, MarshalAs(UnmanagedType.BStr)] string Spare);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1610818384)]
         short readEmissionModeAndEReceiptTransmissionStatus([In] short OperatorCode, [In, MarshalAs(UnmanagedType.BStr)] string TillId, [In] short ZReportNumber, [In] short dateDD, [In] short dateMM, [In] short dateYY, [In, MarshalAs(UnmanagedType.BStr)] string RequestType, [In, Optional, DefaultParameterValue(""), MarshalAs(UnmanagedType.BStr)] string Spare);
         [DispId(1610818385), MethodImpl(MethodImplOptions.InternalCall)]
