@@ -444,11 +444,11 @@ Partial Public Class Form0_Main
         ' port and serial number in the array are left untouched.
         If commSetUpByMelreRaConfig = False Then
             If PrinterSerialCOMRadioButton.Checked Then
-                printersSettingsArray(printerNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.COMM_TYPE_COM
+                printersSettingsArray(printerNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.EPS_SERIAL_COMM
             ElseIf PrinterLANRadioButton.Checked Then
-                printersSettingsArray(printerNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.COMM_TYPE_LAN
+                printersSettingsArray(printerNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.EPS_TCP_COMM
             Else    'USB
-                printersSettingsArray(printerNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.COMM_TYPE_USB
+                printersSettingsArray(printerNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.EPS_USB_COMM
             End If
             ' The NumericUpDown value is stored as a string.
             printersSettingsArray(printerNumber).serialCOMNumber = PrinterSerialPortNumber.Value
@@ -472,9 +472,9 @@ Partial Public Class Form0_Main
         ' whatever they already show.
         If commSetUpByMelreRaConfig = False Then
             ' Any comm modality other than COM or LAN is shown as USB.
-            If printersSettingsArray(currentPrinterNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.COMM_TYPE_COM Then
+            If printersSettingsArray(currentPrinterNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.EPS_SERIAL_COMM Then
                 PrinterSerialCOMRadioButton.Checked = True
-            ElseIf printersSettingsArray(currentPrinterNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.COMM_TYPE_LAN Then
+            ElseIf printersSettingsArray(currentPrinterNumber).commModality = MelreRa.enumEPS_COMM_MODALITY.EPS_TCP_COMM Then
                 PrinterLANRadioButton.Checked = True
             Else
                 PrinterUSBRadioButton.Checked = True
