@@ -98,9 +98,9 @@ Partial Public Class Form0_Main
                 End If
             Else
                 If currentLanguage = languages.ITALIAN Then
-                    MsgBox("Test di comunicazione fallito: la stampante " + Str(printerNumber) + " non risponde.")
+                    MsgBox("Test di comunicazione fallito: la stampante" + Str(printerNumber) + " non risponde.")
                 Else
-                    MsgBox("Communication test failed: printer " + Str(printerNumber) + " does not answer.")
+                    MsgBox("Communication test failed: printer" + Str(printerNumber) + " does not answer.")
                 End If
                 If MelreRaTraceLogOn = False Then traceLogSuggestionMessage()
             End If
