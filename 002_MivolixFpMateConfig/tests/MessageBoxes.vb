@@ -41,4 +41,23 @@ Friend Module Program
         Application.DoEvents()
         Return form
     End Function
+
+    ' Selects the tab that holds the control, so that its Visible tells what the user sees.
+    Public Function OnItsTab(Of T As Control)(ByVal ctrl As T) As T
+        Dim parent As Control = ctrl.Parent
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        End While
+        Return ctrl
+    End Function
+
+    ' Clicks the button with the message boxes closed, and returns their strings.
+    Public Function Click(ByVal button As Button) As List(Of String)
+        OnItsTab(button)
+        Using boxes As New MessageBoxes()
+            button.PerformClick()
+            Return boxes.Texts
+        End Using
+    End Function
 End Module

@@ -2,15 +2,11 @@ Public Class PrintersTabTests
     Private Const LanPrinter As String = "channel=""lan"" ipAddress=""127.0.0.1"" tcpPort=""9100"" oem=""M"" rtDeviceType=""I"" model=""FP"" fiscalNumber=""4711"""
 
     Private Shared Function RunCommunicationTest(ByVal form As Form0_Main, ByVal lan As Boolean, ByVal port As String) As List(Of String)
-        form.lowerTabControl.SelectedTab = form.PrintersTabPage
-        form.PrinterInstalledCheckBox.Checked = True
+        OnItsTab(form.PrinterInstalledCheckBox).Checked = True
         If lan Then form.PrinterLANRadioButton.Checked = True Else form.PrinterUSBRadioButton.Checked = True
         form.PrinterIPAddressTextBox.Text = "127.0.0.1"
         form.PrinterTCPPortTextBox.Text = port
-        Using boxes As New MessageBoxes()
-            form.PrinterCommunicationTestButton.PerformClick()
-            Return boxes.Texts
-        End Using
+        Return Click(form.PrinterCommunicationTestButton)
     End Function
 
     <Fact>
@@ -43,8 +39,7 @@ Public Class PrintersTabTests
     <Fact>
     Public Sub EachChannelShowsItsOwnGroups()
         Using form As Form0_Main = ShowForm()
-            form.lowerTabControl.SelectedTab = form.PrintersTabPage
-            form.PrinterInstalledCheckBox.Checked = True
+            OnItsTab(form.PrinterInstalledCheckBox).Checked = True
             form.PrinterLANRadioButton.Checked = True
             Assert.True(form.PrinterIPAddressGroupBox.Visible And form.PrinterTCPPortGroupBox.Visible)
             Assert.False(form.PrinterSerialPortGroupBox.Visible Or form.PrinterBaudRateGroupBox.Visible Or form.PrinterUSBGroupBox.Visible)
