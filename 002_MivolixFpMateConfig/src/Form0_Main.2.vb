@@ -231,7 +231,9 @@ Partial Public Class Form0_Main
 
     Private Sub enableLowPaperMsgCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles enableLowPaperMsgCheckBox.CheckedChanged
         Try
-            showControls(enableLowPaperMsgCheckBox.Checked, paperLowGroupBox, lblPaperRollReplaceTime, paperRollReplaceTimeInSeconds)
+            ' The paper low group holds this check box, so it stays shown and its choices follow the check.
+            paperLowGroupBox.Visible = True
+            showControls(enableLowPaperMsgCheckBox.Checked, paperLowAlwaysRadioButton, paperLowRestrictedRadioButton, lblPaperRollReplaceTime, paperRollReplaceTimeInSeconds)
         Catch ex As Exception
             showRunTimeErrorMsgBox(ERROR_EnaNearToEndPaperMsg_CheckedChanged, Err.Number, ex.Message)
         End Try

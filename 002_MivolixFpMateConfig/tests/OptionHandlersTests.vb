@@ -14,7 +14,8 @@ Public Class OptionHandlersTests
                 Tuple.Create(form.ClosureLogFileManagementCheckBox, CType(form.ClosureLogFileName, Control)),
                 Tuple.Create(form.MivolixFpMateLogFileManagementCheckBox, CType(form.MivolixFpMateLogFilePath, Control)),
                 Tuple.Create(form.LogFileAgeingCheckBox, CType(form.MaxOldLogFiles, Control)),
-                Tuple.Create(form.enableLowPaperMsgCheckBox, CType(form.paperRollReplaceTimeInSeconds, Control))}
+                Tuple.Create(form.enableLowPaperMsgCheckBox, CType(form.paperRollReplaceTimeInSeconds, Control)),
+                Tuple.Create(form.enableLowPaperMsgCheckBox, CType(form.paperLowAlwaysRadioButton, Control))}
             For Each pair As Tuple(Of CheckBox, Control) In options
                 For Each checked As Boolean In {True, False, True}
                     pair.Item1.Checked = checked
