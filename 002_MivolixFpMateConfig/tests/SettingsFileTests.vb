@@ -68,6 +68,22 @@ Public Class SettingsFileTests
     End Sub
 
     <Fact>
+    Public Sub AnUnreadableSettingsFileIsReportedAndTheDefaultsStay()
+        File.WriteAllText(Path.Combine(folder, "MivolixFpMate.xml"), "<MivolixFpMate><settings")
+        Dim texts As List(Of String)
+        Dim form As Form0_Main
+        Using boxes As New MessageBoxes()
+            form = ShowForm()
+            texts = boxes.Texts
+        End Using
+        Using form
+            Assert.Contains("1012", texts.Single())
+            Assert.True(form.InputFileExtensionXmlRadioButton.Checked)
+            Assert.False(form.PrinterInstalledCheckBox.Checked)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WithMelreRaConfigSettingUpTheCommunicationThePrinterNumberStaysOnTheInstalledPrinter()
         File.WriteAllText(Path.Combine(folder, "MelreRaConfig.xml"), "<MelreRaConfig commSetUpByMelreRaConfig=""True"" />")
         Using form As Form0_Main = ShowForm()
