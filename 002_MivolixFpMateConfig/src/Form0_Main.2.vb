@@ -199,7 +199,7 @@ Partial Public Class Form0_Main
 
     Private Sub ClosureLogFileManagementCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosureLogFileManagementCheckBox.CheckedChanged
         Try
-            showControls(ClosureLogFileManagementCheckBox.Checked, ClosureLogFileName, lblClosureLogFileExt, ClosureLogFileExt, lblClosureLogFilePath, ClosureLogFilePath)
+            showControls(ClosureLogFileManagementCheckBox.Checked, lblClosureLogFileName, ClosureLogFileName, lblClosureLogFileExt, ClosureLogFileExt, lblClosureLogFilePath, ClosureLogFilePath)
         Catch ex As Exception
             showRunTimeErrorMsgBox(ERROR_ClosureLogFileManagement_CheckedChanged, Err.Number, ex.Message)
         End Try

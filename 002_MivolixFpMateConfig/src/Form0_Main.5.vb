@@ -139,7 +139,7 @@ Partial Public Class Form0_Main
 
         'Closure Log files
         ClosureLogFileManagementCheckBox.Checked = True
-        lblClosureLogFileName.Visible = False
+        lblClosureLogFileName.Visible = True
         ClosureLogFileName.Visible = True
         ClosureLogFileName.Text = "RepZLog"
         lblClosureLogFileExt.Visible = True
@@ -357,7 +357,15 @@ Partial Public Class Form0_Main
                     Exit For
                 End If
 
-                If IsNumeric(fourPart(id)) Then
+                If IsNumeric(fourPart(id)) AndAlso (CDbl(fourPart(id)) < 0 Or CDbl(fourPart(id)) > 255) Then
+                    If currentLanguage = languages.ITALIAN Then
+                        MsgBox("Formato indirizzo IP errato." + errorMessageSuffix)
+                    Else
+                        MsgBox("IP address format error." + errorMessageSuffix)
+                    End If
+                    returnValue = False
+                    Exit For
+                ElseIf IsNumeric(fourPart(id)) Then
                     ip(id) = fourPart(id)
                 Else
                     If currentLanguage = languages.ITALIAN Then

@@ -267,7 +267,7 @@ Partial Public Class Form0_Main
     Const ERROR_mivolixFormat_CheckedChanged As Integer = 1039
     Const ERROR_ditronFormat_CheckedChanged As Integer = 1040
     Const ERROR_ShowPrinterInstalledMsgBox As Integer = 1041
-    Const ERROR_ShowOnePrinterAlreadyInstalledMsgBox As Integer = 1041
+    Const ERROR_ShowOnePrinterAlreadyInstalledMsgBox As Integer = 1044
     Const ERROR_ShowNoSetUpMessage As Integer = 1042
     Const ERROR_SetPrn_Communication As Integer = 1043
     Const ERROR_PrinterUSBRadioButton_CheckedChanged As Integer = 1047
