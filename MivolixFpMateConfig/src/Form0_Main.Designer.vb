@@ -1,3 +1,5 @@
+Option Explicit On
+
 Partial Public Class Form0_Main
     Inherits System.Windows.Forms.Form
 
@@ -1788,6 +1790,11 @@ Partial Public Class Form0_Main
         Me.ResumeLayout(False)
 
     End Sub
+
+#End Region
+
+
+#Region "Auto-generate part by Windows Form Editor"
 
 #End Region
 

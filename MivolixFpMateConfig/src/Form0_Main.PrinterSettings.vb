@@ -2,7 +2,7 @@ Imports System.Xml
 Imports System.Resources
 Partial Public Class Form0_Main
     Inherits System.Windows.Forms.Form
-    'Form0_Main.vb contains code relevant to:
+    'Form0_Main.PrinterSettings.vb contains code relevant to:
     '- Material data fiscali\modello stampante
     '- Codici cassa
     '- Impostazioni Stampante\Impostazioni porta seriale
