@@ -33,14 +33,9 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("PrinterReset", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short PrinterResetRet_InternalArray;
-            PrinterResetRet_InternalArray = ocx.PrinterReset(operatorCode);
-
-
-
             // The result is returned without inspection, so a nonzero or negative reply never
             // becomes an exception here; callers must test it themselves.
-            return PrinterResetRet_InternalArray;
+            return ocx.PrinterReset(operatorCode);
         }
         /// <summary>
         /// Forwards operatorCode and then requiredOperator. Both are short, so swapping them at a
@@ -53,12 +48,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opXTotOprPer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opXTotOprPerRet_InternalArray;
-            opXTotOprPerRet_InternalArray = ocx.opXTotOprPer(operatorCode, requiredOperator);
-
-
-
-            return opXTotOprPerRet_InternalArray;
+            return ocx.opXTotOprPer(operatorCode, requiredOperator);
         }
         /// <summary>
         /// opXTotOreGior and opXTotOrePer, which follows, both take a single operatorCode and
@@ -72,12 +62,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opXTotOreGior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opXTotOreGiorRet_InternalArray;
-            opXTotOreGiorRet_InternalArray = ocx.opXTotOreGior(operatorCode);
-
-
-
-            return opXTotOreGiorRet_InternalArray;
+            return ocx.opXTotOreGior(operatorCode);
         }
         /// <summary>
         /// Twin of opXTotOreGior, with the same lone operatorCode; only the ocx member differs.
@@ -89,12 +74,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opXTotOrePer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opXTotOrePerRet_InternalArray;
-            opXTotOrePerRet_InternalArray = ocx.opXTotOrePer(operatorCode);
-
-
-
-            return opXTotOrePerRet_InternalArray;
+            return ocx.opXTotOrePer(operatorCode);
         }
         /// <summary>
         /// Passes operatorCode and departmentCode untouched. A department code must fit in a short,
@@ -107,12 +87,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opXTotRepGior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opXTotRepGiorRet_InternalArray;
-            opXTotRepGiorRet_InternalArray = ocx.opXTotRepGior(operatorCode, departmentCode);
-
-
-
-            return opXTotRepGiorRet_InternalArray;
+            return ocx.opXTotRepGior(operatorCode, departmentCode);
         }
         /// <summary>
         /// Same arguments as opXTotRepGior, forwarded to ocx.opXTotRepPer. No range check on
@@ -125,12 +100,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opXTotRepPer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opXTotRepPerRet_InternalArray;
-            opXTotRepPerRet_InternalArray = ocx.opXTotRepPer(operatorCode, departmentCode);
-
-
-
-            return opXTotRepPerRet_InternalArray;
+            return ocx.opXTotRepPer(operatorCode, departmentCode);
         }
         /// <summary>
         /// opZChiusuraFisc forwards only the operator code and records nothing about having been
@@ -144,12 +114,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZChiusuraFisc", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZChiusuraFiscRet_InternalArray;
-            opZChiusuraFiscRet_InternalArray = ocx.opZChiusuraFisc(operatorCode);
-
-
-
-            return opZChiusuraFiscRet_InternalArray;
+            return ocx.opZChiusuraFisc(operatorCode);
         }
         /// <summary>
         /// Single operatorCode, passed straight through. It shares its signature with opZTotFinPer
@@ -162,12 +127,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotFinGior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotFinGiorRet_InternalArray;
-            opZTotFinGiorRet_InternalArray = ocx.opZTotFinGior(operatorCode);
-
-
-
-            return opZTotFinGiorRet_InternalArray;
+            return ocx.opZTotFinGior(operatorCode);
         }
         /// <summary>
         /// Forwards operatorCode and then codPLU. Because codPLU is a short, codes above 32767
@@ -181,12 +141,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotPLUGior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotPLUGiorRet_InternalArray;
-            opZTotPLUGiorRet_InternalArray = ocx.opZTotPLUGior(operatorCode, codPLU);
-
-
-
-            return opZTotPLUGiorRet_InternalArray;
+            return ocx.opZTotPLUGior(operatorCode, codPLU);
         }
         /// <summary>
         /// Four arguments go through in order: operatorCode, registerOperation, codPLUExt and
@@ -200,12 +155,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("GetPrintResetPluTotalsExt", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short GetPrintResetPluTotalsExtRet_InternalArray;
-            GetPrintResetPluTotalsExtRet_InternalArray = ocx.GetPrintResetPluTotalsExt(operatorCode, registerOperation, codPLUExt, ean13);
-
-
-
-            return GetPrintResetPluTotalsExtRet_InternalArray;
+            return ocx.GetPrintResetPluTotalsExt(operatorCode, registerOperation, codPLUExt, ean13);
         }
         /// <summary>
         /// Reaches ocx.opZTotOreGior with operatorCode alone. Its X-prefixed twin opXTotOreGior has
@@ -218,12 +168,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotOreGior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotOreGiorRet_InternalArray;
-            opZTotOreGiorRet_InternalArray = ocx.opZTotOreGior(operatorCode);
-
-
-
-            return opZTotOreGiorRet_InternalArray;
+            return ocx.opZTotOreGior(operatorCode);
         }
         /// <summary>
         /// Same signature as opXTotOprPer and opZTotOprPer: operatorCode first, requiredOperator
@@ -236,12 +181,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotOprGior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotOprGiorRet_InternalArray;
-            opZTotOprGiorRet_InternalArray = ocx.opZTotOprGior(operatorCode, requiredOperator);
-
-
-
-            return opZTotOprGiorRet_InternalArray;
+            return ocx.opZTotOprGior(operatorCode, requiredOperator);
         }
         /// <summary>
         /// Differs from opZTotFinGior only in the ocx member it invokes; the single operatorCode is
@@ -254,12 +194,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotFinPer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotFinPerRet_InternalArray;
-            opZTotFinPerRet_InternalArray = ocx.opZTotFinPer(operatorCode);
-
-
-
-            return opZTotFinPerRet_InternalArray;
+            return ocx.opZTotFinPer(operatorCode);
         }
         /// <summary>
         /// Mirrors opZTotPLUGior, sending operatorCode and codPLU on in that order. The same 32767
@@ -272,12 +207,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotPLUPer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotPLUPerRet_InternalArray;
-            opZTotPLUPerRet_InternalArray = ocx.opZTotPLUPer(operatorCode, codPLU);
-
-
-
-            return opZTotPLUPerRet_InternalArray;
+            return ocx.opZTotPLUPer(operatorCode, codPLU);
         }
         /// <summary>
         /// Single-argument pass-through. Like every method here, it returns the control's reply
@@ -290,12 +220,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotOrePer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotOrePerRet_InternalArray;
-            opZTotOrePerRet_InternalArray = ocx.opZTotOrePer(operatorCode);
-
-
-
-            return opZTotOrePerRet_InternalArray;
+            return ocx.opZTotOrePer(operatorCode);
         }
         /// <summary>
         /// operatorCode and requiredOperator reach the control in declared order. Nothing here
@@ -308,12 +233,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZTotOprPer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZTotOprPerRet_InternalArray;
-            opZTotOprPerRet_InternalArray = ocx.opZTotOprPer(operatorCode, requiredOperator);
-
-
-
-            return opZTotOprPerRet_InternalArray;
+            return ocx.opZTotOprPer(operatorCode, requiredOperator);
         }
         /// <summary>
         /// zRepStart and zRepEnd are forwarded as a pair with no check that the start comes first.
@@ -327,12 +247,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZFNumPro", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZFNumProRet_InternalArray;
-            opZFNumProRet_InternalArray = ocx.opZFNumPro(operatorCode, zRepStart, zRepEnd);
-
-
-
-            return opZFNumProRet_InternalArray;
+            return ocx.opZFNumPro(operatorCode, zRepStart, zRepEnd);
         }
         /// <summary>
         /// The two dates travel after operatorCode as six separate shorts, in day, month, year
@@ -346,12 +261,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZFDate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZFDateRet_InternalArray;
-            opZFDateRet_InternalArray = ocx.opZFDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
-
-
-
-            return opZFDateRet_InternalArray;
+            return ocx.opZFDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
         }
         /// <summary>
         /// Takes the same seven arguments as opZFDate, in the same order, and forwards them to a
@@ -365,12 +275,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZSommaSFDate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZSommaSFDateRet_InternalArray;
-            opZSommaSFDateRet_InternalArray = ocx.opZSommaSFDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
-
-
-
-            return opZSommaSFDateRet_InternalArray;
+            return ocx.opZSommaSFDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
         }
         /// <summary>
         /// Forwards operatorCode only and returns the control's reply untouched.
@@ -382,12 +287,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opZFiscMem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opZFiscMemRet_InternalArray;
-            opZFiscMemRet_InternalArray = ocx.opZFiscMem(operatorCode);
-
-
-
-            return opZFiscMemRet_InternalArray;
+            return ocx.opZFiscMem(operatorCode);
         }
         /// <summary>
         /// Begins the opReadTotaleFinanziario group. Each takes an MelreRa.enumEPS_PERIODO period,
@@ -402,12 +302,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioReparto", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioRepartoRet_InternalArray;
-            opReadTotaleFinanziarioRepartoRet_InternalArray = ocx.opReadTotaleFinanziarioReparto(period, departmentCode);
-
-
-
-            return opReadTotaleFinanziarioRepartoRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioReparto(period, departmentCode);
         }
         /// <summary>
         /// Takes the period only; the enum value is handed on with no mapping or validation.
@@ -419,12 +314,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioResi", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioResiRet_InternalArray;
-            opReadTotaleFinanziarioResiRet_InternalArray = ocx.opReadTotaleFinanziarioResi(period);
-
-
-
-            return opReadTotaleFinanziarioResiRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioResi(period);
         }
         /// <summary>
         /// Same single-period shape as opReadTotaleFinanziarioResi, differing only in the ocx
@@ -437,12 +327,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioStorni", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioStorniRet_InternalArray;
-            opReadTotaleFinanziarioStorniRet_InternalArray = ocx.opReadTotaleFinanziarioStorni(period);
-
-
-
-            return opReadTotaleFinanziarioStorniRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioStorni(period);
         }
         /// <summary>
         /// Period-only reading. This layer neither retries nor falls back, so a failing call is
@@ -455,12 +340,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioCorrezioni", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioCorrezioniRet_InternalArray;
-            opReadTotaleFinanziarioCorrezioniRet_InternalArray = ocx.opReadTotaleFinanziarioCorrezioni(period);
-
-
-
-            return opReadTotaleFinanziarioCorrezioniRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioCorrezioni(period);
         }
         /// <summary>
         /// One enum argument, one ocx call. If the control throws, the exception leaves this method
@@ -473,12 +353,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioAnnulliScontrino", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioAnnulliScontrinoRet_InternalArray;
-            opReadTotaleFinanziarioAnnulliScontrinoRet_InternalArray = ocx.opReadTotaleFinanziarioAnnulliScontrino(period);
-
-
-
-            return opReadTotaleFinanziarioAnnulliScontrinoRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioAnnulliScontrino(period);
         }
         /// <summary>
         /// opReadTotaleFinanziarioScontiVal and opReadTotaleFinanziarioScontiPerc, which follows,
@@ -491,12 +366,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioScontiVal", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioScontiValRet_InternalArray;
-            opReadTotaleFinanziarioScontiValRet_InternalArray = ocx.opReadTotaleFinanziarioScontiVal(period);
-
-
-
-            return opReadTotaleFinanziarioScontiValRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioScontiVal(period);
         }
         /// <summary>
         /// Forwards the period to the Perc member exactly as received.
@@ -508,12 +378,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioScontiPerc", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioScontiPercRet_InternalArray;
-            opReadTotaleFinanziarioScontiPercRet_InternalArray = ocx.opReadTotaleFinanziarioScontiPerc(period);
-
-
-
-            return opReadTotaleFinanziarioScontiPercRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioScontiPerc(period);
         }
         /// <summary>
         /// Like opReadTotaleFinanziarioMaggiorazioniVal further down, this takes only the period;
@@ -526,12 +391,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioMaggiorazioniPerc", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioMaggiorazioniPercRet_InternalArray;
-            opReadTotaleFinanziarioMaggiorazioniPercRet_InternalArray = ocx.opReadTotaleFinanziarioMaggiorazioniPerc(period);
-
-
-
-            return opReadTotaleFinanziarioMaggiorazioniPercRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioMaggiorazioniPerc(period);
         }
         /// <summary>
         /// Period-only reading. It shares its signature with
@@ -544,12 +404,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioRecCreditiContanti", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioRecCreditiContantiRet_InternalArray;
-            opReadTotaleFinanziarioRecCreditiContantiRet_InternalArray = ocx.opReadTotaleFinanziarioRecCreditiContanti(period);
-
-
-
-            return opReadTotaleFinanziarioRecCreditiContantiRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioRecCreditiContanti(period);
         }
         /// <summary>
         /// Adds currencyCode after period. Since period is an enum and currencyCode a short,
@@ -562,12 +417,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioEntrateCont", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioEntrateContRet_InternalArray;
-            opReadTotaleFinanziarioEntrateContRet_InternalArray = ocx.opReadTotaleFinanziarioEntrateCont(period, currencyCode);
-
-
-
-            return opReadTotaleFinanziarioEntrateContRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioEntrateCont(period, currencyCode);
         }
         /// <summary>
         /// Takes the same period and currencyCode pair as opReadTotaleFinanziarioEntrateCont and
@@ -580,12 +430,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioUsciteCont", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioUsciteContRet_InternalArray;
-            opReadTotaleFinanziarioUsciteContRet_InternalArray = ocx.opReadTotaleFinanziarioUsciteCont(period, currencyCode);
-
-
-
-            return opReadTotaleFinanziarioUsciteContRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioUsciteCont(period, currencyCode);
         }
         /// <summary>
         /// currencyCode is a short with no range check here. A value the control does not recognise
@@ -598,12 +443,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioContantiVal", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioContantiValRet_InternalArray;
-            opReadTotaleFinanziarioContantiValRet_InternalArray = ocx.opReadTotaleFinanziarioContantiVal(period, currencyCode);
-
-
-
-            return opReadTotaleFinanziarioContantiValRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioContantiVal(period, currencyCode);
         }
         /// <summary>
         /// Takes the period alone, without the currencyCode of opReadTotaleFinanziarioContantiVal
@@ -616,12 +456,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioContanti", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioContantiRet_InternalArray;
-            opReadTotaleFinanziarioContantiRet_InternalArray = ocx.opReadTotaleFinanziarioContanti(period);
-
-
-
-            return opReadTotaleFinanziarioContantiRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioContanti(period);
         }
         /// <summary>
         /// Single period argument. Nothing here caches a reading, so every call goes to the control
@@ -634,12 +469,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioRecCreditiAssegni", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioRecCreditiAssegniRet_InternalArray;
-            opReadTotaleFinanziarioRecCreditiAssegniRet_InternalArray = ocx.opReadTotaleFinanziarioRecCreditiAssegni(period);
-
-
-
-            return opReadTotaleFinanziarioRecCreditiAssegniRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioRecCreditiAssegni(period);
         }
         /// <summary>
         /// Forwards period and then currencyCode, in that order, with no conversion.
@@ -651,12 +481,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioEntrateAssegni", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioEntrateAssegniRet_InternalArray;
-            opReadTotaleFinanziarioEntrateAssegniRet_InternalArray = ocx.opReadTotaleFinanziarioEntrateAssegni(period, currencyCode);
-
-
-
-            return opReadTotaleFinanziarioEntrateAssegniRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioEntrateAssegni(period, currencyCode);
         }
         /// <summary>
         /// Identical signature to opReadTotaleFinanziarioEntrateAssegni; only the ocx member
@@ -669,12 +494,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioUsciteAssegni", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioUsciteAssegniRet_InternalArray;
-            opReadTotaleFinanziarioUsciteAssegniRet_InternalArray = ocx.opReadTotaleFinanziarioUsciteAssegni(period, currencyCode);
-
-
-
-            return opReadTotaleFinanziarioUsciteAssegniRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioUsciteAssegni(period, currencyCode);
         }
         /// <summary>
         /// Takes a currencyCode as well as the period, unlike opReadTotaleFinanziarioContanti,
@@ -687,12 +507,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioAssegni", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioAssegniRet_InternalArray;
-            opReadTotaleFinanziarioAssegniRet_InternalArray = ocx.opReadTotaleFinanziarioAssegni(period, currencyCode);
-
-
-
-            return opReadTotaleFinanziarioAssegniRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioAssegni(period, currencyCode);
         }
         /// <summary>
         /// nCartaCC is forwarded as the second argument after period, with no range check in this
@@ -705,12 +520,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioCredCC", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioCredCCRet_InternalArray;
-            opReadTotaleFinanziarioCredCCRet_InternalArray = ocx.opReadTotaleFinanziarioCredCC(period, nCartaCC);
-
-
-
-            return opReadTotaleFinanziarioCredCCRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioCredCC(period, nCartaCC);
         }
         /// <summary>
         /// ticketNumber follows period. As a short it cannot exceed 32767, so larger values must be
@@ -723,12 +533,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioTicket", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioTicketRet_InternalArray;
-            opReadTotaleFinanziarioTicketRet_InternalArray = ocx.opReadTotaleFinanziarioTicket(period, ticketNumber);
-
-
-
-            return opReadTotaleFinanziarioTicketRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioTicket(period, ticketNumber);
         }
         /// <summary>
         /// vatCode follows period. The same two-argument shape is used by
@@ -741,12 +546,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioTasse", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioTasseRet_InternalArray;
-            opReadTotaleFinanziarioTasseRet_InternalArray = ocx.opReadTotaleFinanziarioTasse(period, vatCode);
-
-
-
-            return opReadTotaleFinanziarioTasseRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioTasse(period, vatCode);
         }
         /// <summary>
         /// Period only, passed straight to the control; the reply is returned unread.
@@ -758,12 +558,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioApertureCassetto", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioApertureCassettoRet_InternalArray;
-            opReadTotaleFinanziarioApertureCassettoRet_InternalArray = ocx.opReadTotaleFinanziarioApertureCassetto(period);
-
-
-
-            return opReadTotaleFinanziarioApertureCassettoRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioApertureCassetto(period);
         }
         /// <summary>
         /// Period-only reading. It sits beside opReadTotaleFinanziarioPrimoNrUltimoNrFattura and
@@ -776,12 +571,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioFatture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioFattureRet_InternalArray;
-            opReadTotaleFinanziarioFattureRet_InternalArray = ocx.opReadTotaleFinanziarioFatture(period);
-
-
-
-            return opReadTotaleFinanziarioFattureRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioFatture(period);
         }
         /// <summary>
         /// Same single-enum shape as the neighbouring period-only readings; only the invoked member
@@ -794,12 +584,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioRicevute", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioRicevuteRet_InternalArray;
-            opReadTotaleFinanziarioRicevuteRet_InternalArray = ocx.opReadTotaleFinanziarioRicevute(period);
-
-
-
-            return opReadTotaleFinanziarioRicevuteRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioRicevute(period);
         }
         /// <summary>
         /// First of three consecutive methods, ending with
@@ -813,12 +598,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioScontriniFiscali", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioScontriniFiscaliRet_InternalArray;
-            opReadTotaleFinanziarioScontriniFiscaliRet_InternalArray = ocx.opReadTotaleFinanziarioScontriniFiscali(period);
-
-
-
-            return opReadTotaleFinanziarioScontriniFiscaliRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioScontriniFiscali(period);
         }
         /// <summary>
         /// Second of the three same-signature readings; the period passes through unchanged.
@@ -830,12 +610,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioScontriniMemoriaFiscale", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioScontriniMemoriaFiscaleRet_InternalArray;
-            opReadTotaleFinanziarioScontriniMemoriaFiscaleRet_InternalArray = ocx.opReadTotaleFinanziarioScontriniMemoriaFiscale(period);
-
-
-
-            return opReadTotaleFinanziarioScontriniMemoriaFiscaleRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioScontriniMemoriaFiscale(period);
         }
         /// <summary>
         /// Third of the three same-signature readings; as with the others, the reply is returned
@@ -848,12 +623,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioScontriniNonFiscali", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioScontriniNonFiscaliRet_InternalArray;
-            opReadTotaleFinanziarioScontriniNonFiscaliRet_InternalArray = ocx.opReadTotaleFinanziarioScontriniNonFiscali(period);
-
-
-
-            return opReadTotaleFinanziarioScontriniNonFiscaliRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioScontriniNonFiscali(period);
         }
         /// <summary>
         /// Period-only pass-through. This class keeps no count or state between readings.
@@ -865,12 +635,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioChiusureGiornaliere", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioChiusureGiornaliereRet_InternalArray;
-            opReadTotaleFinanziarioChiusureGiornaliereRet_InternalArray = ocx.opReadTotaleFinanziarioChiusureGiornaliere(period);
-
-
-
-            return opReadTotaleFinanziarioChiusureGiornaliereRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioChiusureGiornaliere(period);
         }
         /// <summary>
         /// Period-only pass-through to ocx.opReadTotaleFinanziarioFiscaleGiornaliero, with the
@@ -883,12 +648,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioFiscaleGiornaliero", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioFiscaleGiornalieroRet_InternalArray;
-            opReadTotaleFinanziarioFiscaleGiornalieroRet_InternalArray = ocx.opReadTotaleFinanziarioFiscaleGiornaliero(period);
-
-
-
-            return opReadTotaleFinanziarioFiscaleGiornalieroRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioFiscaleGiornaliero(period);
         }
         /// <summary>
         /// nContante follows period and is forwarded without any check on its value.
@@ -900,12 +660,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioContantiConDesc", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioContantiConDescRet_InternalArray;
-            opReadTotaleFinanziarioContantiConDescRet_InternalArray = ocx.opReadTotaleFinanziarioContantiConDesc(period, nContante);
-
-
-
-            return opReadTotaleFinanziarioContantiConDescRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioContantiConDesc(period, nContante);
         }
         /// <summary>
         /// The only method here that takes no argument. The ocx check is still made first, so an
@@ -918,12 +673,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadGranTotaleNdc", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadGranTotaleNdcRet_InternalArray;
-            opReadGranTotaleNdcRet_InternalArray = ocx.opReadGranTotaleNdc();
-
-
-
-            return opReadGranTotaleNdcRet_InternalArray;
+            return ocx.opReadGranTotaleNdc();
         }
         /// <summary>
         /// Takes the period only, with the same shape and handling as the other period-only
@@ -936,12 +686,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioNoteDiCredito", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioNoteDiCreditoRet_InternalArray;
-            opReadTotaleFinanziarioNoteDiCreditoRet_InternalArray = ocx.opReadTotaleFinanziarioNoteDiCredito(period);
-
-
-
-            return opReadTotaleFinanziarioNoteDiCreditoRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioNoteDiCredito(period);
         }
         /// <summary>
         /// Counterpart of opReadTotaleFinanziarioMaggiorazioniPerc above; the same period value can
@@ -954,12 +699,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioMaggiorazioniVal", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioMaggiorazioniValRet_InternalArray;
-            opReadTotaleFinanziarioMaggiorazioniValRet_InternalArray = ocx.opReadTotaleFinanziarioMaggiorazioniVal(period);
-
-
-
-            return opReadTotaleFinanziarioMaggiorazioniValRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioMaggiorazioniVal(period);
         }
         /// <summary>
         /// Period only. Whatever the control returns comes back as a single short.
@@ -971,12 +711,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioPrimoNrUltimoNrFattura", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioPrimoNrUltimoNrFatturaRet_InternalArray;
-            opReadTotaleFinanziarioPrimoNrUltimoNrFatturaRet_InternalArray = ocx.opReadTotaleFinanziarioPrimoNrUltimoNrFattura(period);
-
-
-
-            return opReadTotaleFinanziarioPrimoNrUltimoNrFatturaRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioPrimoNrUltimoNrFattura(period);
         }
         /// <summary>
         /// Shares its period and vatCode shape with opReadTotaleFinanziarioTasse. Both arguments
@@ -989,12 +724,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioTasseFatture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotaleFinanziarioTasseFattureRet_InternalArray;
-            opReadTotaleFinanziarioTasseFattureRet_InternalArray = ocx.opReadTotaleFinanziarioTasseFatture(period, vatCode);
-
-
-
-            return opReadTotaleFinanziarioTasseFattureRet_InternalArray;
+            return ocx.opReadTotaleFinanziarioTasseFatture(period, vatCode);
         }
         /// <summary>
         /// Unlike the operator-driven methods, this takes no operatorCode, only codPLU, which is
@@ -1007,12 +737,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotItemAmountPLU", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadTotItemAmountPLURet_InternalArray;
-            opReadTotItemAmountPLURet_InternalArray = ocx.opReadTotItemAmountPLU(codPLU);
-
-
-
-            return opReadTotItemAmountPLURet_InternalArray;
+            return ocx.opReadTotItemAmountPLU(codPLU);
         }
         /// <summary>
         /// Forwards operatorCode only. The method's short reply is the whole output; this wrapper
@@ -1025,12 +750,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadNumeroScontrino", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadNumeroScontrinoRet_InternalArray;
-            opReadNumeroScontrinoRet_InternalArray = ocx.opReadNumeroScontrino(operatorCode);
-
-
-
-            return opReadNumeroScontrinoRet_InternalArray;
+            return ocx.opReadNumeroScontrino(operatorCode);
         }
         /// <summary>
         /// tipoBarcode and barcode follow operatorCode. The barcode string goes to the control
@@ -1043,12 +763,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opPrintBarcode", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opPrintBarcodeRet_InternalArray;
-            opPrintBarcodeRet_InternalArray = ocx.opPrintBarcode(operatorCode, tipoBarcode, barcode);
-
-
-
-            return opPrintBarcodeRet_InternalArray;
+            return ocx.opPrintBarcode(operatorCode, tipoBarcode, barcode);
         }
         /// <summary>
         /// operatorCode-only pass-through whose reply is returned untouched.
@@ -1060,12 +775,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opTestPrinter", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opTestPrinterRet_InternalArray;
-            opTestPrinterRet_InternalArray = ocx.opTestPrinter(operatorCode);
-
-
-
-            return opTestPrinterRet_InternalArray;
+            return ocx.opTestPrinter(operatorCode);
         }
         /// <summary>
         /// Ten arguments are forwarded in declared order: operatorCode, position, width, height,
@@ -1080,12 +790,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opPrintBarcodeExtended", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opPrintBarcodeExtendedRet_InternalArray;
-            opPrintBarcodeExtendedRet_InternalArray = ocx.opPrintBarcodeExtended(operatorCode, position, width, height, hRI, hRIF, extra1, extra2, typeBarcode, barcode);
-
-
-
-            return opPrintBarcodeExtendedRet_InternalArray;
+            return ocx.opPrintBarcodeExtended(operatorCode, position, width, height, hRI, hRIF, extra1, extra2, typeBarcode, barcode);
         }
         /// <summary>
         /// adjustmentAmount is a decimal passed on as given. No rounding, scaling or sign check
@@ -1098,12 +803,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opRepartoValPlus", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opRepartoValPlusRet_InternalArray;
-            opRepartoValPlusRet_InternalArray = ocx.opRepartoValPlus(operatorCode, adjustmentAmount);
-
-
-
-            return opRepartoValPlusRet_InternalArray;
+            return ocx.opRepartoValPlus(operatorCode, adjustmentAmount);
         }
         /// <summary>
         /// Same operatorCode and decimal signature as opRepartoValPlus, differing only in the ocx
@@ -1116,12 +816,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opSubTotValPlus", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opSubTotValPlusRet_InternalArray;
-            opSubTotValPlusRet_InternalArray = ocx.opSubTotValPlus(operatorCode, adjustmentAmount);
-
-
-
-            return opSubTotValPlusRet_InternalArray;
+            return ocx.opSubTotValPlus(operatorCode, adjustmentAmount);
         }
         /// <summary>
         /// The quantity is a float with about seven significant digits. A quantity of 0.1, for
@@ -1136,12 +831,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opRepartoLight", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opRepartoLightRet_InternalArray;
-            opRepartoLightRet_InternalArray = ocx.opRepartoLight(operatorCode, quantity, description32, price, departmentCode, textAlignment);
-
-
-
-            return opRepartoLightRet_InternalArray;
+            return ocx.opRepartoLight(operatorCode, quantity, description32, price, departmentCode, textAlignment);
         }
         /// <summary>
         /// Forwards operatorCode only and returns the control's reply without interpreting it.
@@ -1153,12 +843,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadStato", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadStatoRet_InternalArray;
-            opReadStatoRet_InternalArray = ocx.opReadStato(operatorCode);
-
-
-
-            return opReadStatoRet_InternalArray;
+            return ocx.opReadStato(operatorCode);
         }
         /// <summary>
         /// Same single-operatorCode shape as opReadStato; only the ocx member differs.
@@ -1170,12 +855,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadDGFEState", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadDGFEStateRet_InternalArray;
-            opReadDGFEStateRet_InternalArray = ocx.opReadDGFEState(operatorCode);
-
-
-
-            return opReadDGFEStateRet_InternalArray;
+            return ocx.opReadDGFEState(operatorCode);
         }
         /// <summary>
         /// codPLUExt and ean13 pass through in that order. GetPLUPriceExt, which follows, has the
@@ -1188,12 +868,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("GetPLUExt", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short GetPLUExtRet_InternalArray;
-            GetPLUExtRet_InternalArray = ocx.GetPLUExt(codPLUExt, ean13);
-
-
-
-            return GetPLUExtRet_InternalArray;
+            return ocx.GetPLUExt(codPLUExt, ean13);
         }
         /// <summary>
         /// Identical arguments to GetPLUExt. As there, ean13 is not checked here.
@@ -1205,12 +880,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("GetPLUPriceExt", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short GetPLUPriceExtRet_InternalArray;
-            GetPLUPriceExtRet_InternalArray = ocx.GetPLUPriceExt(codPLUExt, ean13);
-
-
-
-            return GetPLUPriceExtRet_InternalArray;
+            return ocx.GetPLUPriceExt(codPLUExt, ean13);
         }
         /// <summary>
         /// nPluKey is forwarded alone, without an operator code, limited only by the short range.
@@ -1222,12 +892,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadDirectPLUKey", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadDirectPLUKeyRet_InternalArray;
-            opReadDirectPLUKeyRet_InternalArray = ocx.opReadDirectPLUKey(nPluKey);
-
-
-
-            return opReadDirectPLUKeyRet_InternalArray;
+            return ocx.opReadDirectPLUKey(nPluKey);
         }
         /// <summary>
         /// pS2Key is forwarded as received, with no range or mapping applied.
@@ -1239,12 +904,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadPS2Key", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short opReadPS2KeyRet_InternalArray;
-            opReadPS2KeyRet_InternalArray = ocx.opReadPS2Key(pS2Key);
-
-
-
-            return opReadPS2KeyRet_InternalArray;
+            return ocx.opReadPS2Key(pS2Key);
         }
         /// <summary>
         /// Each of the four configuration readings from here down takes one short selector and
@@ -1257,12 +917,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("readLanConfiguration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short readLanConfigurationRet_InternalArray;
-            readLanConfigurationRet_InternalArray = ocx.readLanConfiguration(lanParameter);
-
-
-
-            return readLanConfigurationRet_InternalArray;
+            return ocx.readLanConfiguration(lanParameter);
         }
         /// <summary>
         /// emailParameter is passed straight to the control, with the same single-selector shape as
@@ -1275,12 +930,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("readEmailConfiguration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short readEmailConfigurationRet_InternalArray;
-            readEmailConfigurationRet_InternalArray = ocx.readEmailConfiguration(emailParameter);
-
-
-
-            return readEmailConfigurationRet_InternalArray;
+            return ocx.readEmailConfiguration(emailParameter);
         }
         /// <summary>
         /// scoSicuroParameter is forwarded without a check; the control alone decides whether the
@@ -1293,12 +943,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("readScontrinoSicuroConfiguration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short readScontrinoSicuroConfigurationRet_InternalArray;
-            readScontrinoSicuroConfigurationRet_InternalArray = ocx.readScontrinoSicuroConfiguration(scoSicuroParameter);
-
-
-
-            return readScontrinoSicuroConfigurationRet_InternalArray;
+            return ocx.readScontrinoSicuroConfiguration(scoSicuroParameter);
         }
         /// <summary>
         /// Last of the configuration readings. receiptImageParameter goes through unchanged and the
@@ -1311,12 +956,7 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("readReceiptImageConfiguration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            short readReceiptImageConfigurationRet_InternalArray;
-            readReceiptImageConfigurationRet_InternalArray = ocx.readReceiptImageConfiguration(receiptImageParameter);
-
-
-
-            return readReceiptImageConfigurationRet_InternalArray;
+            return ocx.readReceiptImageConfiguration(receiptImageParameter);
         }
     }
 }

@@ -10,7 +10,7 @@ namespace AxMelreRa
 {
     public partial class AxMivolixFPControl : AxHost
     {
-        #region ???
+        #region Properties
 
         [DispId(1745034231)]
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]

@@ -31,10 +31,8 @@ namespace AxMelreRa
                     vatPercentage8,
                     vatPercentage9,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("progDeferredVATTableExt");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("progDeferredVATTableExt");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -44,8 +42,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progDeferredVATTableExt", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.progDeferredVATTableExt(dateDD, dateMM, dateYYYY, ventilazione, vatPercentage1, vatPercentage2, vatPercentage3, vatPercentage4, vatPercentage5, vatPercentage6, vatPercentage7, vatPercentage8, vatPercentage9, spare);
-            return result;
+            return this.ocx.progDeferredVATTableExt(dateDD, dateMM, dateYYYY, ventilazione, vatPercentage1, vatPercentage2, vatPercentage3, vatPercentage4, vatPercentage5, vatPercentage6, vatPercentage7, vatPercentage8, vatPercentage9, spare);
         }
         
         /// <summary>
@@ -57,10 +54,8 @@ namespace AxMelreRa
             }
             object[] paramsArray = new object[] {
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("readEFTPOSConfiguration");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("readEFTPOSConfiguration");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -70,8 +65,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readEFTPOSConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readEFTPOSConfiguration(spare);
-            return result;
+            return this.ocx.readEFTPOSConfiguration(spare);
         }
         
         /// <summary>
@@ -81,8 +75,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readWebAppMemTypeConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readWebAppMemTypeConfiguration();
-            return result;
+            return this.ocx.readWebAppMemTypeConfiguration();
         }
         
         /// <summary>
@@ -95,10 +88,8 @@ namespace AxMelreRa
             object[] paramsArray = new object[] {
                     index,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("readATECOConfiguration");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("readATECOConfiguration");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -108,8 +99,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readATECOConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readATECOConfiguration(index, spare);
-            return result;
+            return this.ocx.readATECOConfiguration(index, spare);
         }
         
         /// <summary>
@@ -122,10 +112,8 @@ namespace AxMelreRa
             object[] paramsArray = new object[] {
                     index,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("readAccessControlConfiguration");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("readAccessControlConfiguration");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -135,8 +123,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readAccessControlConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readAccessControlConfiguration(index, spare);
-            return result;
+            return this.ocx.readAccessControlConfiguration(index, spare);
         }
         
         /// <summary>
@@ -149,10 +136,8 @@ namespace AxMelreRa
             object[] paramsArray = new object[] {
                     barcodePLU,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("opReadPLUTableByBarcode");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("opReadPLUTableByBarcode");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -162,8 +147,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadPLUTableByBarcode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadPLUTableByBarcode(barcodePLU, spare);
-            return result;
+            return this.ocx.opReadPLUTableByBarcode(barcodePLU, spare);
         }
         
         /// <summary>
@@ -176,10 +160,8 @@ namespace AxMelreRa
             object[] paramsArray = new object[] {
                     barcodePLU,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("GetPLUByBarcode");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("GetPLUByBarcode");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -189,8 +171,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetPLUByBarcode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.GetPLUByBarcode(barcodePLU, spare);
-            return result;
+            return this.ocx.GetPLUByBarcode(barcodePLU, spare);
         }
         
         /// <summary>
@@ -215,10 +196,8 @@ namespace AxMelreRa
                     yYEnd,
                     notUsed,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("exportMFMPRContentToFile");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("exportMFMPRContentToFile");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -228,8 +207,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("exportMFMPRContentToFile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.exportMFMPRContentToFile(exportDataSource, fileFormat, outputType, exportMode, startZReportNumber, endZReportNumber, dDStart, mMStart, yYStart, dDEnd, mMEnd, yYEnd, notUsed, spare);
-            return result;
+            return this.ocx.exportMFMPRContentToFile(exportDataSource, fileFormat, outputType, exportMode, startZReportNumber, endZReportNumber, dDStart, mMStart, yYStart, dDEnd, mMEnd, yYEnd, notUsed, spare);
         }
         
         /// <summary>
@@ -242,10 +220,8 @@ namespace AxMelreRa
             object[] paramsArray = new object[] {
                     folderType,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("archiveRejectedFilesByType");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("archiveRejectedFilesByType");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -255,8 +231,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("archiveRejectedFilesByType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.archiveRejectedFilesByType(folderType, spare);
-            return result;
+            return this.ocx.archiveRejectedFilesByType(folderType, spare);
         }
         
         /// <summary>
@@ -271,10 +246,8 @@ namespace AxMelreRa
                     printMode,
                     description,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("progLotteryMessage");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("progLotteryMessage");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -284,8 +257,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progLotteryMessage", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.progLotteryMessage(index, printMode, description, spare);
-            return result;
+            return this.ocx.progLotteryMessage(index, printMode, description, spare);
         }
         
         /// <summary>
@@ -310,10 +282,8 @@ namespace AxMelreRa
                     endFiscalDocumentNumber,
                     notUsed,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("exportContentToFile");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("exportContentToFile");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -323,8 +293,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("exportContentToFile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.exportContentToFile(exportDestination, exportDataSource, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, startZReportNumber, endZReportNumber, startFiscalDocumentNumber, endFiscalDocumentNumber, notUsed, spare);
-            return result;
+            return this.ocx.exportContentToFile(exportDestination, exportDataSource, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, startZReportNumber, endZReportNumber, startFiscalDocumentNumber, endFiscalDocumentNumber, notUsed, spare);
         }
         
         /// <summary>
@@ -343,10 +312,8 @@ namespace AxMelreRa
                     dateYY,
                     documentType,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("searchAndReadLotteryDocStatus");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("searchAndReadLotteryDocStatus");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -356,8 +323,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("searchAndReadLotteryDocStatus", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.searchAndReadLotteryDocStatus(tillId, zReportNumber, fiscalDocumentNumber, dateDD, dateMM, dateYY, documentType, spare);
-            return result;
+            return this.ocx.searchAndReadLotteryDocStatus(tillId, zReportNumber, fiscalDocumentNumber, dateDD, dateMM, dateYY, documentType, spare);
         }
         
         /// <summary>
@@ -370,10 +336,8 @@ namespace AxMelreRa
             object[] paramsArray = new object[] {
                     index,
                     ""};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("readLotteryMessage");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("readLotteryMessage");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -383,8 +347,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readLotteryMessage", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readLotteryMessage(index, spare);
-            return result;
+            return this.ocx.readLotteryMessage(index, spare);
         }
         
         /// <summary>
@@ -394,8 +357,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opPrintQRCode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opPrintQRCode(operatorCode, horizontalPosition, size, dataType, errorCorrection, qRCodeType, qRCodeData);
-            return result;
+            return this.ocx.opPrintQRCode(operatorCode, horizontalPosition, size, dataType, errorCorrection, qRCodeType, qRCodeData);
         }
         
         /// <summary>
@@ -405,8 +367,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ResetPrinter", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.ResetPrinter(operatorCode);
-            return result;
+            return this.ocx.ResetPrinter(operatorCode);
         }
         
         /// <summary>
@@ -416,8 +377,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readMPDFileSystemPartitionDetails", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readMPDFileSystemPartitionDetails(operatorCode, index);
-            return result;
+            return this.ocx.readMPDFileSystemPartitionDetails(operatorCode, index);
         }
         
         /// <summary>
@@ -427,8 +387,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioAnnulliDocumentoInCorso", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadTotaleFinanziarioAnnulliDocumentoInCorso(period);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioAnnulliDocumentoInCorso(period);
         }
         
         /// <summary>
@@ -438,8 +397,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioDocumentiCommerciali", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadTotaleFinanziarioDocumentiCommerciali(period);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioDocumentiCommerciali(period);
         }
         
         /// <summary>
@@ -449,8 +407,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioDocumentiGestionali", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadTotaleFinanziarioDocumentiGestionali(period);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioDocumentiGestionali(period);
         }
         
         /// <summary>
@@ -460,8 +417,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioDifferenzeTicket", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadTotaleFinanziarioDifferenzeTicket(period);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioDifferenzeTicket(period);
         }
         
         /// <summary>
@@ -471,8 +427,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioDocDiReso", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result = this.ocx.opReadTotaleFinanziarioDocDiReso(period);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioDocDiReso(period);
         }
         
         /// <summary>
@@ -482,8 +437,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioDocDiAnnullo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result = this.ocx.opReadTotaleFinanziarioDocDiAnnullo(period);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioDocDiAnnullo(period);
         }
         
         /// <summary>
@@ -493,8 +447,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadGranTotaleDocDiReso", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadGranTotaleDocDiReso();
-            return result;
+            return this.ocx.opReadGranTotaleDocDiReso();
         }
         
         /// <summary>
@@ -504,8 +457,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadGranTotaleDocDiAnnullo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadGranTotaleDocDiAnnullo();
-            return result;
+            return this.ocx.opReadGranTotaleDocDiAnnullo();
         }
         
         /// <summary>
@@ -515,8 +467,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioTasseByType", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opReadTotaleFinanziarioTasseByType(period, taxCounterType, vatCode);
-            return result;
+            return this.ocx.opReadTotaleFinanziarioTasseByType(period, taxCounterType, vatCode);
         }
         
         /// <summary>
@@ -526,8 +477,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadTotaleOperatori", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result = this.ocx.opReadTotaleOperatori(period, ref requiredOperator);
-            return result;
+            return this.ocx.opReadTotaleOperatori(period, ref requiredOperator);
         }
         
         /// <summary>
@@ -537,8 +487,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opTestNetworkConnectivity", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.opTestNetworkConnectivity(connectivityTestRequested);
-            return result;
+            return this.ocx.opTestNetworkConnectivity(connectivityTestRequested);
         }
         
         /// <summary>
@@ -548,8 +497,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progWebServerConfigurationExt", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.progWebServerConfigurationExt(webServerUserID, webServerPassword, webServerSSLMode, webSocketMode);
-            return result;
+            return this.ocx.progWebServerConfigurationExt(webServerUserID, webServerPassword, webServerSSLMode, webSocketMode);
         }
         
         /// <summary>
@@ -559,8 +507,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("setFirmwareUpgradeURL", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result = this.ocx.setFirmwareUpgradeURL(firmwareURLFileType, firmwareURL);
-            return result;
+            return this.ocx.setFirmwareUpgradeURL(firmwareURLFileType, firmwareURL);
         }
         
         /// <summary>
@@ -577,10 +524,8 @@ namespace AxMelreRa
                     password,
                     firmwareOriginType,
                     "   "};
-            System.Type t = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo m = t.GetMethod("beginLoadFirmware");
-            short result = ((short)(m.Invoke(this.ocx, paramsArray)));
-            return result;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("beginLoadFirmware");
+            return ((short)(methodInfo.Invoke(this.ocx, paramsArray)));
         }
         
         /// <summary>
@@ -590,8 +535,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("beginLoadFirmware", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.beginLoadFirmware(codiceFiscaleTecnico, partitaIVALaboratorio, userID, password, firmwareOriginType, spare);
-            return result;
+            return this.ocx.beginLoadFirmware(codiceFiscaleTecnico, partitaIVALaboratorio, userID, password, firmwareOriginType, spare);
         }
         
         /// <summary>
@@ -601,8 +545,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progHistoricalVATConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.progHistoricalVATConfiguration(index, dateDD, dateMM, dateYYYY, departmentOffsetMode, personalisedOffsetMultiple);
-            return result;
+            return this.ocx.progHistoricalVATConfiguration(index, dateDD, dateMM, dateYYYY, departmentOffsetMode, personalisedOffsetMultiple);
         }
         
         /// <summary>
@@ -612,8 +555,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progAutoZReportEmissionTimeExt", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.progAutoZReportEmissionTimeExt(autoZReportMode, printX01FinancialReport, timeHH, timeMM);
-            return result;
+            return this.ocx.progAutoZReportEmissionTimeExt(autoZReportMode, printX01FinancialReport, timeHH, timeMM);
         }
         
         /// <summary>
@@ -623,8 +565,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readFirmwareUpgradeURL", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readFirmwareUpgradeURL(firmwareURLFileType);
-            return result;
+            return this.ocx.readFirmwareUpgradeURL(firmwareURLFileType);
         }
         
         /// <summary>
@@ -634,8 +575,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readHistoricalVATConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readHistoricalVATConfiguration(index);
-            return result;
+            return this.ocx.readHistoricalVATConfiguration(index);
         }
         
         /// <summary>
@@ -645,8 +585,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("setRTServiceEvent", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.setRTServiceEvent(numIndexInterventionFunction, authorisedTechCF, labTaxCode, retailerTaxCode, dateDD, dateMM, dateYYYY, timeHH, timeMM, timeSS, interventionDescription);
-            return result;
+            return this.ocx.setRTServiceEvent(numIndexInterventionFunction, authorisedTechCF, labTaxCode, retailerTaxCode, dateDD, dateMM, dateYYYY, timeHH, timeMM, timeSS, interventionDescription);
         }
         
         /// <summary>
@@ -656,8 +595,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readRTServiceEventRecord", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readRTServiceEventRecord(numIndexInterventionFunction, ref numSequenceRecord);
-            return result;
+            return this.ocx.readRTServiceEventRecord(numIndexInterventionFunction, ref numSequenceRecord);
         }
         
         /// <summary>
@@ -667,8 +605,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("resetWebServer", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result = this.ocx.resetWebServer();
-            return result;
+            return this.ocx.resetWebServer();
         }
         
         /// <summary>
@@ -678,8 +615,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progForcedPaperWidth58", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.progForcedPaperWidth58(password);
-            return result;
+            return this.ocx.progForcedPaperWidth58(password);
         }
         
         /// <summary>
@@ -689,8 +625,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readForcedPaperWidth58", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.readForcedPaperWidth58();
-            return result;
+            return this.ocx.readForcedPaperWidth58();
         }
         
         /// <summary>
@@ -700,8 +635,7 @@ namespace AxMelreRa
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("checkDocumentRefundVoidStatus", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result = this.ocx.checkDocumentRefundVoidStatus(documentType, rTFiscalSerialNumber11, dateDD, dateMM, dateYYYY, fiscalDocumentNumber, zReportNumber);
-            return result;
+            return this.ocx.checkDocumentRefundVoidStatus(documentType, rTFiscalSerialNumber11, dateDD, dateMM, dateYYYY, fiscalDocumentNumber, zReportNumber);
         }
     }
 }

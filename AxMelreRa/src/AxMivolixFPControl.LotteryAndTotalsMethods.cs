@@ -47,8 +47,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.readEReceiptDocStatus(tillId, zReportNumber, fiscalDocumentNumber, dateDD, dateMM, dateYY, documentType, spare);
-                return ret;
+                return ocx.readEReceiptDocStatus(tillId, zReportNumber, fiscalDocumentNumber, dateDD, dateMM, dateYY, documentType, spare);
             }
         }
 
@@ -65,8 +64,7 @@ namespace AxMelreRa
             }
             else
             {
-                System.Object ret = ocx.resetUserControl();
-                return ret;
+                return ocx.resetUserControl();
             }
         }
 
@@ -85,8 +83,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.printDuplicateReceipt(operatorCode);
-                return ret;
+                return ocx.printDuplicateReceipt(operatorCode);
             }
         }
 
@@ -110,8 +107,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecBusinessTaxCode(operatorCode, businessTaxCode);
-                return ret;
+                return ocx.PrintRecBusinessTaxCode(operatorCode, businessTaxCode);
             }
         }
 
@@ -134,8 +130,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecBusinessTaxId(operatorCode, businessTaxId);
-                return ret;
+                return ocx.PrintRecBusinessTaxId(operatorCode, businessTaxId);
             }
         }
 
@@ -159,8 +154,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecPersonalTaxCode(operatorCode, personalTaxCode);
-                return ret;
+                return ocx.PrintRecPersonalTaxCode(operatorCode, personalTaxCode);
             }
         }
 
@@ -183,8 +177,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecPersonalTaxId(operatorCode, personalTaxId);
-                return ret;
+                return ocx.PrintRecPersonalTaxId(operatorCode, personalTaxId);
             }
         }
 
@@ -216,8 +209,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecSubtotalAdjustment(operatorCode, description32, adjustmentAmount, adjustmentKind, textAlignment);
-                return ret;
+                return ocx.PrintRecSubtotalAdjustment(operatorCode, description32, adjustmentAmount, adjustmentKind, textAlignment);
             }
         }
 
@@ -249,11 +241,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opRepartoModificatoreLight", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { operatorCode, description32, price, modifierType, departmentCode, textAlignment, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoOpRepMod = typeEpsFP.GetMethod("opRepartoModificatoreLight");
-            short ret = (short)methodInfoOpRepMod.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("opRepartoModificatoreLight");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -287,8 +276,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opRepartoModificatoreLight(operatorCode, description32, price, modifierType, departmentCode, textAlignment, spare);
-                return ret;
+                return ocx.opRepartoModificatoreLight(operatorCode, description32, price, modifierType, departmentCode, textAlignment, spare);
             }
         }
 
@@ -321,11 +309,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("PrintRecModifier", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { operatorCode, description32, price, modifierType, departmentCode, textAlignment, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoPrintRecModifier = typeEpsFP.GetMethod("PrintRecModifier");
-            short ret = (short)methodInfoPrintRecModifier.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("PrintRecModifier");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -358,8 +343,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecModifier(operatorCode, description32, price, modifierType, departmentCode, textAlignment, spare);
-                return ret;
+                return ocx.PrintRecModifier(operatorCode, description32, price, modifierType, departmentCode, textAlignment, spare);
             }
         }
 
@@ -388,11 +372,8 @@ namespace AxMelreRa
             }
 
             object[] methodParams = new object[] { operatorCode, tillId, zReportNumber, dateDD, dateMM, dateYY, requestType, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoReadLotteryStatus = typeEpsFP.GetMethod("readLotteryQueueAndTransmissionStatus");
-            short ret = (short)methodInfoReadLotteryStatus.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("readLotteryQueueAndTransmissionStatus");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -420,8 +401,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.readLotteryQueueAndTransmissionStatus(operatorCode, tillId, zReportNumber, dateDD, dateMM, dateYY, requestType, spare);
-                return ret;
+                return ocx.readLotteryQueueAndTransmissionStatus(operatorCode, tillId, zReportNumber, dateDD, dateMM, dateYY, requestType, spare);
             }
         }
 
@@ -443,11 +423,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opCodLotteria", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { operatorCode, codiceLotteria, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoepsCodLotteria = typeEpsFP.GetMethod("opCodLotteria");
-            short ret = (short)methodInfoepsCodLotteria.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("opCodLotteria");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -469,8 +446,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opCodLotteria(operatorCode, codiceLotteria, spare);
-                return ret;
+                return ocx.opCodLotteria(operatorCode, codiceLotteria, spare);
             }
         }
 
@@ -494,11 +470,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("PrintRecLotteryCode", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { operatorCode, lotteryCode, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoPrintRecLotteryCode = typeEpsFP.GetMethod("PrintRecLotteryCode");
-            short ret = (short)methodInfoPrintRecLotteryCode.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("PrintRecLotteryCode");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -522,8 +495,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecLotteryCode(operatorCode, lotteryCode, spare);
-                return ret;
+                return ocx.PrintRecLotteryCode(operatorCode, lotteryCode, spare);
             }
         }
 
@@ -545,11 +517,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("PrintRecLotteryId", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { operatorCode, lotteryId, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoPrintRecLotteryId = typeEpsFP.GetMethod("PrintRecLotteryId");
-            short ret = (short)methodInfoPrintRecLotteryId.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("PrintRecLotteryId");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -572,8 +541,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.PrintRecLotteryId(operatorCode, lotteryId, spare);
-                return ret;
+                return ocx.PrintRecLotteryId(operatorCode, lotteryId, spare);
             }
         }
 
@@ -595,8 +563,7 @@ namespace AxMelreRa
             }
             else
             {
-                System.Object ret = ocx.opReadTotaleFinanziarioOperatori(period, ref requiredOperator);
-                return ret;
+                return ocx.opReadTotaleFinanziarioOperatori(period, ref requiredOperator);
             }
         }
 
@@ -617,8 +584,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioRepartoAcconti(period, departmentCode);
-                return ret;
+                return ocx.opReadTotaleFinanziarioRepartoAcconti(period, departmentCode);
             }
         }
 
@@ -639,8 +605,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioRepartoOmaggi(period, departmentCode);
-                return ret;
+                return ocx.opReadTotaleFinanziarioRepartoOmaggi(period, departmentCode);
             }
         }
 
@@ -661,8 +626,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioRepartoBuoniMonouso(period, departmentCode);
-                return ret;
+                return ocx.opReadTotaleFinanziarioRepartoBuoniMonouso(period, departmentCode);
             }
         }
 
@@ -687,8 +651,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioNonRiscossiByType(period, notPaidCounterType, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioNonRiscossiByType(period, notPaidCounterType, spare);
             }
         }
 
@@ -711,8 +674,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioNonRiscossiByType(period, notPaidCounterType, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioNonRiscossiByType(period, notPaidCounterType, spare);
             }
         }
 
@@ -735,8 +697,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioScontiAPagareGenerici(period, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioScontiAPagareGenerici(period, spare);
             }
         }
 
@@ -757,8 +718,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioScontiAPagareGenerici(period, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioScontiAPagareGenerici(period, spare);
             }
         }
 
@@ -781,8 +741,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioScontiAPagareMultiuso(period, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioScontiAPagareMultiuso(period, spare);
             }
         }
 
@@ -802,8 +761,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioScontiAPagareMultiuso(period, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioScontiAPagareMultiuso(period, spare);
             }
         }
 
@@ -822,11 +780,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioArrotondamentiPerDifetto", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { period, (short)0 };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoArrotondamentiPerDifetto = typeEpsFP.GetMethod("opReadTotaleFinanziarioArrotondamentiPerDifetto");
-            short ret = (short)methodInfoArrotondamentiPerDifetto.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("opReadTotaleFinanziarioArrotondamentiPerDifetto");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -847,8 +802,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioArrotondamentiPerDifetto(period, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioArrotondamentiPerDifetto(period, spare);
             }
         }
 
@@ -867,11 +821,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("opReadTotaleFinanziarioArrotondamentiPerEccesso", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { period, (short)0 };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoArrotondamentiPerEccesso = typeEpsFP.GetMethod("opReadTotaleFinanziarioArrotondamentiPerEccesso");
-            short ret = (short)methodInfoArrotondamentiPerEccesso.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("opReadTotaleFinanziarioArrotondamentiPerEccesso");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -891,8 +842,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadTotaleFinanziarioArrotondamentiPerEccesso(period, spare);
-                return ret;
+                return ocx.opReadTotaleFinanziarioArrotondamentiPerEccesso(period, spare);
             }
         }
 
@@ -914,8 +864,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opReadRTMatrFisc(operatorCode);
-                return ret;
+                return ocx.opReadRTMatrFisc(operatorCode);
             }
         }
 
@@ -936,8 +885,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.GetFiscalManufacturingRTSerialNumber(operatorCode);
-                return ret;
+                return ocx.GetFiscalManufacturingRTSerialNumber(operatorCode);
             }
         }
 
@@ -977,12 +925,9 @@ namespace AxMelreRa
             {
                 throw new AxHost.InvalidActiveXStateException("opProgRepartoEsteso", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
             object[] methodParams = new object[] { departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit, salesType, departmentMode, aTECOIndex, "" };
-            System.Reflection.MethodInfo methodInfoProgRepartoEsteso = typeEpsFP.GetMethod("opProgRepartoEsteso");
-            short ret = (short)methodInfoProgRepartoEsteso.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("opProgRepartoEsteso");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -1025,8 +970,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.opProgRepartoEsteso(departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit, salesType, departmentMode, aTECOIndex, spare);
-                return ret;
+                return ocx.opProgRepartoEsteso(departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit, salesType, departmentMode, aTECOIndex, spare);
             }
         }
 
@@ -1067,11 +1011,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("SetDepartmentExt", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit, salesType, departmentMode, aTECOIndex, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoSetDepartmentExt = typeEpsFP.GetMethod("SetDepartmentExt");
-            short ret = (short)methodInfoSetDepartmentExt.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("SetDepartmentExt");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -1113,8 +1054,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.SetDepartmentExt(departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit, salesType, departmentMode, aTECOIndex, spare);
-                return ret;
+                return ocx.SetDepartmentExt(departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit, salesType, departmentMode, aTECOIndex, spare);
             }
         }
 
@@ -1156,12 +1096,9 @@ namespace AxMelreRa
             {
                 throw new AxHost.InvalidActiveXStateException("progEFTPOSConfiguration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
             object[] methodParams = new object[] { activationDeactivationMode, printDevice, numberOfCopies, pOS_TerminalID, communicationInterface, pOS_IPaddress, pOS_TCPPortNumber, timeOut, "" };
-            System.Reflection.MethodInfo methodInfoProgEFTPOS = typeEpsFP.GetMethod("progEFTPOSConfiguration");
-            short ret = (short)methodInfoProgEFTPOS.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("progEFTPOSConfiguration");
+            return (short)methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -1204,8 +1141,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.progEFTPOSConfiguration(activationDeactivationMode, printDevice, numberOfCopies, pOS_TerminalID, communicationInterface, pOS_IPaddress, pOS_TCPPortNumber, timeOut, spare);
-                return ret;
+                return ocx.progEFTPOSConfiguration(activationDeactivationMode, printDevice, numberOfCopies, pOS_TerminalID, communicationInterface, pOS_IPaddress, pOS_TCPPortNumber, timeOut, spare);
             }
         }
 
@@ -1226,8 +1162,7 @@ namespace AxMelreRa
             }
             else
             {
-                short ret = ocx.progWebAppMemTypeConfiguration(webAppMemType);
-                return ret;
+                return ocx.progWebAppMemTypeConfiguration(webAppMemType);
             }
         }
 
@@ -1251,11 +1186,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("progATECOConfiguration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { index, aTECO_Code, ventilazione, ventilazionVATColumnPrintMode, "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoProgATECO = typeEpsFP.GetMethod("progATECOConfiguration");
-            System.Object ret = methodInfoProgATECO.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("progATECOConfiguration");
+            return methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -1279,8 +1211,7 @@ namespace AxMelreRa
             }
             else
             {
-                System.Object ret = ocx.progATECOConfiguration(index, aTECO_Code, ventilazione, ventilazionVATColumnPrintMode, spare);
-                return ret;
+                return ocx.progATECOConfiguration(index, aTECO_Code, ventilazione, ventilazionVATColumnPrintMode, spare);
             }
         }
 
@@ -1302,11 +1233,8 @@ namespace AxMelreRa
                 throw new AxHost.InvalidActiveXStateException("progOrManageAccessControl", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             object[] methodParams = new object[] { index, "", "" };
-            Type typeEpsFP = typeof(MelreRa._MivolixFPControl);
-            System.Reflection.MethodInfo methodInfoAccessControl = typeEpsFP.GetMethod("progOrManageAccessControl");
-            System.Object ret = methodInfoAccessControl.Invoke(ocx, methodParams);
-
-            return ret;
+            System.Reflection.MethodInfo methodInfo = typeof(MelreRa._MivolixFPControl).GetMethod("progOrManageAccessControl");
+            return methodInfo.Invoke(ocx, methodParams);
         }
 
         /// <summary>
@@ -1330,8 +1258,7 @@ namespace AxMelreRa
             }
             else
             {
-                System.Object ret = ocx.progOrManageAccessControl(index, parameterValue, spare);
-                return ret;
+                return ocx.progOrManageAccessControl(index, parameterValue, spare);
             }
         }
     }

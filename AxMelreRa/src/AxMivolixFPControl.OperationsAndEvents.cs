@@ -34,10 +34,7 @@ namespace AxMelreRa
 				// a caller can tell which command was attempted while the control was not usable.
 				throw new AxHost.InvalidActiveXStateException("opProductData", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opProductData(productCode, description20, priceKind, price, departmentCode);
-			return result;
+			return ocx.opProductData(productCode, description20, priceKind, price, departmentCode);
 		}
 		
 		/// <summary>
@@ -50,10 +47,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opMissingProductData", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opMissingProductData();
-			return result;
+			return ocx.opMissingProductData();
 		}
 		
 		/// <summary>
@@ -66,10 +60,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opProductDataForDisplay", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opProductDataForDisplay(description20, priceKind, price);
-			return result;
+			return ocx.opProductDataForDisplay(description20, priceKind, price);
 		}
 		
 		/// <summary>
@@ -82,10 +73,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAlzoCarta", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAlzoCarta(operatorCode, tipoCarta);
-			return result;
+			return ocx.opAlzoCarta(operatorCode, tipoCarta);
 		}
 		
 		/// <summary>
@@ -98,10 +86,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opActivateESCPOSCommand", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opActivateESCPOSCommand(operatorCode, lenCommands, notUsed, extra);
-			return result;
+			return ocx.opActivateESCPOSCommand(operatorCode, lenCommands, notUsed, extra);
 		}
 		
 		/// <summary>
@@ -113,10 +98,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opApriCassetto", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opApriCassetto(operatorCode);
-			return result;
+			return ocx.opApriCassetto(operatorCode);
 		}
 		
 		/// <summary>
@@ -129,15 +111,13 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAddRowDesc", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
 			// The argument array follows the interface's parameter order. Its sixth slot is an
 			// empty string, so this call matches the overload below called with extra set to "".
-			object[] tempRefParam = new object[]{operatorCode, rowType, rowIndex, rowFont, rowText, ""};
+			object[] paramsArray = new object[]{operatorCode, rowType, rowIndex, rowFont, rowText, ""};
 			// GetMethod finds the interface member by name. MethodInfo.Invoke wraps any exception
 			// thrown inside the call in a TargetInvocationException, which the direct call below
 			// does not do. The cast then unboxes the returned short.
-			result =(short) typeof(MelreRa._MivolixFPControl).GetMethod("opAddRowDesc").Invoke(ocx, tempRefParam);
-			return result;
+			return (short)typeof(MelreRa._MivolixFPControl).GetMethod("opAddRowDesc").Invoke(ocx, paramsArray);
 		}
 		
 		/// <summary>
@@ -150,10 +130,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAddRowDesc", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAddRowDesc(operatorCode, rowType, rowIndex, rowFont, rowText, extra);
-			return result;
+			return ocx.opAddRowDesc(operatorCode, rowType, rowIndex, rowFont, rowText, extra);
 		}
 		
 		/// <summary>
@@ -166,12 +143,10 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("ReadPrinterRecMessage", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
 			// The fourth array slot holds "" for extra. Nothing from the array is read after the
 			// call, so only the returned status reaches the caller.
-			object[] tempRefParam = new object[]{operatorCode, rowType, rowIndex, ""};
-			result =(short) typeof(MelreRa._MivolixFPControl).GetMethod("ReadPrinterRecMessage").Invoke(ocx, tempRefParam);
-			return result;
+			object[] paramsArray = new object[]{operatorCode, rowType, rowIndex, ""};
+			return (short)typeof(MelreRa._MivolixFPControl).GetMethod("ReadPrinterRecMessage").Invoke(ocx, paramsArray);
 		}
 		
 		/// <summary>
@@ -183,10 +158,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("ReadPrinterRecMessage", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.ReadPrinterRecMessage(operatorCode, rowType, rowIndex, extra);
-			return result;
+			return ocx.ReadPrinterRecMessage(operatorCode, rowType, rowIndex, extra);
 		}
 		
 		/// <summary>
@@ -199,10 +171,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opFattura", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opFattura(operatorCode, invoiceNumber);
-			return result;
+			return ocx.opFattura(operatorCode, invoiceNumber);
 		}
 		
 		public virtual short opRicFiscale(short operatorCode, int fiscalDocumentNumber)
@@ -211,10 +180,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opRicFiscale", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opRicFiscale(operatorCode, fiscalDocumentNumber);
-			return result;
+			return ocx.opRicFiscale(operatorCode, fiscalDocumentNumber);
 		}
 		
 		/// <summary>
@@ -227,10 +193,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opScontrino", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opScontrino(operatorCode);
-			return result;
+			return ocx.opScontrino(operatorCode);
 		}
 		
 		/// <summary>
@@ -243,10 +206,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegno", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegno(operatorCode, importoAssegno);
-			return result;
+			return ocx.opAssegno(operatorCode, importoAssegno);
 		}
 		
 		public virtual short opAttivazioneEuro(short operatorCode)
@@ -255,10 +215,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAttivazioneEuro", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAttivazioneEuro(operatorCode);
-			return result;
+			return ocx.opAttivazioneEuro(operatorCode);
 		}
 		
 		public virtual short opBloccoTastiera(short operatorCode)
@@ -267,10 +224,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opBloccoTastiera", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opBloccoTastiera(operatorCode);
-			return result;
+			return ocx.opBloccoTastiera(operatorCode);
 		}
 		
 		/// <summary>
@@ -283,10 +237,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opMemoryDump", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opMemoryDump(memoryType, initAddress, bytesToRead);
-			return result;
+			return ocx.opMemoryDump(memoryType, initAddress, bytesToRead);
 		}
 		
 		/// <summary>
@@ -299,10 +250,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteRecCredito", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteRecCredito(operatorCode, importo);
-			return result;
+			return ocx.opContanteRecCredito(operatorCode, importo);
 		}
 		
 		public virtual short opContanteEntrate(short operatorCode, decimal importo)
@@ -311,10 +259,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteEntrate", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteEntrate(operatorCode, importo);
-			return result;
+			return ocx.opContanteEntrate(operatorCode, importo);
 		}
 		
 		public virtual short opContanteUscite(short operatorCode, decimal importo)
@@ -323,10 +268,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteUscite", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteUscite(operatorCode, importo);
-			return result;
+			return ocx.opContanteUscite(operatorCode, importo);
 		}
 		
 		public virtual short opAssegnoRecCredito(short operatorCode, decimal importoAssegno)
@@ -335,10 +277,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoRecCredito", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegnoRecCredito(operatorCode, importoAssegno);
-			return result;
+			return ocx.opAssegnoRecCredito(operatorCode, importoAssegno);
 		}
 		
 		public virtual short opAssegnoEntrate(short operatorCode, decimal importoAssegno)
@@ -347,10 +286,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoEntrate", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegnoEntrate(operatorCode, importoAssegno);
-			return result;
+			return ocx.opAssegnoEntrate(operatorCode, importoAssegno);
 		}
 		
 		public virtual short opAssegnoUscite(short operatorCode, decimal importoAssegno)
@@ -359,10 +295,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoUscite", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegnoUscite(operatorCode, importoAssegno);
-			return result;
+			return ocx.opAssegnoUscite(operatorCode, importoAssegno);
 		}
 		
 		/// <summary>
@@ -375,10 +308,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoEntrateVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegnoEntrateVal(operatorCode, currencyCode, currencyAmount);
-			return result;
+			return ocx.opAssegnoEntrateVal(operatorCode, currencyCode, currencyAmount);
 		}
 		
 		public virtual short opAssegnoUsciteVal(short operatorCode, short currencyCode, decimal currencyAmount)
@@ -387,10 +317,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoUsciteVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegnoUsciteVal(operatorCode, currencyCode, currencyAmount);
-			return result;
+			return ocx.opAssegnoUsciteVal(operatorCode, currencyCode, currencyAmount);
 		}
 		
 		/// <summary>
@@ -402,12 +329,10 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
 			// The third slot is the decimal 0m, so this call matches the overload below called
 			// with currencyAmount set to zero.
-			object[] tempRefParam = new object[]{operatorCode, currencyCode, 0m};
-			result =(short) typeof(MelreRa._MivolixFPControl).GetMethod("opAssegnoVal").Invoke(ocx, tempRefParam);
-			return result;
+			object[] paramsArray = new object[]{operatorCode, currencyCode, 0m};
+			return (short)typeof(MelreRa._MivolixFPControl).GetMethod("opAssegnoVal").Invoke(ocx, paramsArray);
 		}
 		
 		public virtual short opAssegnoVal(short operatorCode, short currencyCode, decimal currencyAmount)
@@ -416,10 +341,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opAssegnoVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opAssegnoVal(operatorCode, currencyCode, currencyAmount);
-			return result;
+			return ocx.opAssegnoVal(operatorCode, currencyCode, currencyAmount);
 		}
 		
 		/// <summary>
@@ -432,10 +354,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opApriScontrinoFiscale", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opApriScontrinoFiscale(operatorCode);
-			return result;
+			return ocx.opApriScontrinoFiscale(operatorCode);
 		}
 		
 		public virtual short opChiudiScontrinoFiscale(short operatorCode)
@@ -444,10 +363,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opChiudiScontrinoFiscale", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opChiudiScontrinoFiscale(operatorCode);
-			return result;
+			return ocx.opChiudiScontrinoFiscale(operatorCode);
 		}
 		
 		/// <summary>
@@ -460,10 +376,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("BeginFiscalDocument", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.BeginFiscalDocument(operatorCode, totalAmount, invoiceType, spare);
-			return result;
+			return ocx.BeginFiscalDocument(operatorCode, totalAmount, invoiceType, spare);
 		}
 		
 		public virtual short opBeginFiscalDocument(short operatorCode, decimal totalAmount, short invoiceType, string spare)
@@ -472,10 +385,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opBeginFiscalDocument", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opBeginFiscalDocument(operatorCode, totalAmount, invoiceType, spare);
-			return result;
+			return ocx.opBeginFiscalDocument(operatorCode, totalAmount, invoiceType, spare);
 		}
 		
 		/// <summary>
@@ -488,10 +398,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("PrintFiscalDocumentLine", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.PrintFiscalDocumentLine(operatorCode, rowFont, rowText);
-			return result;
+			return ocx.PrintFiscalDocumentLine(operatorCode, rowFont, rowText);
 		}
 		
 		/// <summary>
@@ -504,10 +411,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("PrintTotalAmountFiscalDocument", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.PrintTotalAmountFiscalDocument(operatorCode, spare);
-			return result;
+			return ocx.PrintTotalAmountFiscalDocument(operatorCode, spare);
 		}
 		
 		public virtual short opPrintTotalAmountFiscalDocument(short operatorCode, string spare)
@@ -516,10 +420,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opPrintTotalAmountFiscalDocument", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opPrintTotalAmountFiscalDocument(operatorCode, spare);
-			return result;
+			return ocx.opPrintTotalAmountFiscalDocument(operatorCode, spare);
 		}
 		
 		/// <summary>
@@ -532,10 +433,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("EndFiscalDocument", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.EndFiscalDocument(operatorCode, confirmed, spare);
-			return result;
+			return ocx.EndFiscalDocument(operatorCode, confirmed, spare);
 		}
 		
 		public virtual short opEndFiscalDocument(short operatorCode, bool confirmed, string spare)
@@ -544,10 +442,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opEndFiscalDocument", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opEndFiscalDocument(operatorCode, confirmed, spare);
-			return result;
+			return ocx.opEndFiscalDocument(operatorCode, confirmed, spare);
 		}
 		
 		/// <summary>
@@ -560,10 +455,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("BeginInsertion", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.BeginInsertion(operatorCode, timeOut, spare);
-			return result;
+			return ocx.BeginInsertion(operatorCode, timeOut, spare);
 		}
 		
 		public virtual short EndInsertion(short operatorCode, string spare)
@@ -572,10 +464,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("EndInsertion", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.EndInsertion(operatorCode, spare);
-			return result;
+			return ocx.EndInsertion(operatorCode, spare);
 		}
 		
 		public virtual short BeginRemoval(short operatorCode, int timeOut, string spare)
@@ -584,10 +473,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("BeginRemoval", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.BeginRemoval(operatorCode, timeOut, spare);
-			return result;
+			return ocx.BeginRemoval(operatorCode, timeOut, spare);
 		}
 		
 		public virtual short EndRemoval(short operatorCode, string spare)
@@ -596,10 +482,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("EndRemoval", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.EndRemoval(operatorCode, spare);
-			return result;
+			return ocx.EndRemoval(operatorCode, spare);
 		}
 		
 		/// <summary>
@@ -611,10 +494,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opStampaVisSubtotale", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opStampaVisSubtotale(operatorCode, typePrint, spareWord);
-			return result;
+			return ocx.opStampaVisSubtotale(operatorCode, typePrint, spareWord);
 		}
 		
 		public virtual short opNonCalcola(short operatorCode, int numero)
@@ -623,10 +503,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opNonCalcola", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opNonCalcola(operatorCode, numero);
-			return result;
+			return ocx.opNonCalcola(operatorCode, numero);
 		}
 		
 		/// <summary>
@@ -639,12 +516,10 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContante", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
 			// The two-slot array matches the interface's two parameters: the operator code, then
 			// the decimal amount set to zero.
-			object[] tempRefParam = new object[]{operatorCode, 0m};
-			result =(short) typeof(MelreRa._MivolixFPControl).GetMethod("opContante").Invoke(ocx, tempRefParam);
-			return result;
+			object[] paramsArray = new object[]{operatorCode, 0m};
+			return (short)typeof(MelreRa._MivolixFPControl).GetMethod("opContante").Invoke(ocx, paramsArray);
 		}
 		
 		public virtual short opContante(short operatorCode, decimal importo)
@@ -653,10 +528,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContante", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContante(operatorCode, importo);
-			return result;
+			return ocx.opContante(operatorCode, importo);
 		}
 		
 		public virtual short opContanteEntrateVal(short operatorCode, short currencyCode, decimal currencyAmount)
@@ -665,10 +537,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteEntrateVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteEntrateVal(operatorCode, currencyCode, currencyAmount);
-			return result;
+			return ocx.opContanteEntrateVal(operatorCode, currencyCode, currencyAmount);
 		}
 		
 		public virtual short opContanteUsciteVal(short operatorCode, short currencyCode, decimal currencyAmount)
@@ -677,10 +546,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteUsciteVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteUsciteVal(operatorCode, currencyCode, currencyAmount);
-			return result;
+			return ocx.opContanteUsciteVal(operatorCode, currencyCode, currencyAmount);
 		}
 		
 		/// <summary>
@@ -692,10 +558,8 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			object[] tempRefParam = new object[]{operatorCode, currencyCode, 0m};
-			result =(short) typeof(MelreRa._MivolixFPControl).GetMethod("opContanteVal").Invoke(ocx, tempRefParam);
-			return result;
+			object[] paramsArray = new object[]{operatorCode, currencyCode, 0m};
+			return (short)typeof(MelreRa._MivolixFPControl).GetMethod("opContanteVal").Invoke(ocx, paramsArray);
 		}
 		
 		public virtual short opContanteVal(short operatorCode, short currencyCode, decimal currencyAmount)
@@ -704,10 +568,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteVal", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteVal(operatorCode, currencyCode, currencyAmount);
-			return result;
+			return ocx.opContanteVal(operatorCode, currencyCode, currencyAmount);
 		}
 		
 		public virtual short opContanteConDesc(short operatorCode, short nContante, decimal importoContante)
@@ -716,10 +577,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opContanteConDesc", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opContanteConDesc(operatorCode, nContante, importoContante);
-			return result;
+			return ocx.opContanteConDesc(operatorCode, nContante, importoContante);
 		}
 		
 		/// <summary>
@@ -732,10 +590,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opPaymentLight", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opPaymentLight(operatorCode, description32, amount, typePayment, indexPayment, textAlignment);
-			return result;
+			return ocx.opPaymentLight(operatorCode, description32, amount, typePayment, indexPayment, textAlignment);
 		}
 		
 		public virtual short opHeaderAggiuntivo(short operatorCode, string descHeader)
@@ -744,10 +599,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opHeaderAggiuntivo", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opHeaderAggiuntivo(operatorCode, descHeader);
-			return result;
+			return ocx.opHeaderAggiuntivo(operatorCode, descHeader);
 		}
 		
 		public virtual short opCorr(short operatorCode)
@@ -756,10 +608,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opCorr", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opCorr(operatorCode);
-			return result;
+			return ocx.opCorr(operatorCode);
 		}
 		
 		/// <summary>
@@ -771,10 +620,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opCredCC", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opCredCC(operatorCode, nCartaCC);
-			return result;
+			return ocx.opCredCC(operatorCode, nCartaCC);
 		}
 		
 		public virtual short opDatiSNoFisc(short operatorCode, short rowFont, string rowText)
@@ -783,10 +629,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opDatiSNoFisc", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opDatiSNoFisc(operatorCode, rowFont, rowText);
-			return result;
+			return ocx.opDatiSNoFisc(operatorCode, rowFont, rowText);
 		}
 		
 		public virtual short opDescAgg(short operatorCode, string descr)
@@ -795,10 +638,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opDescAgg", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opDescAgg(operatorCode, descr);
-			return result;
+			return ocx.opDescAgg(operatorCode, descr);
 		}
 		
 		/// <summary>
@@ -812,10 +652,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opEndSNoFisc", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			object result;
-			
-			result = ocx.opEndSNoFisc(operatorCode);
-			return result;
+			return ocx.opEndSNoFisc(operatorCode);
 		}
 		
 		/// <summary>
@@ -828,10 +665,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opIniSNoFisc", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opIniSNoFisc(operatorCode);
-			return result;
+			return ocx.opIniSNoFisc(operatorCode);
 		}
 		
 		public virtual short opMsgPromo(short operatorCode, string descrMsg)
@@ -840,10 +674,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opMsgPromo", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opMsgPromo(operatorCode, descrMsg);
-			return result;
+			return ocx.opMsgPromo(operatorCode, descrMsg);
 		}
 		
 		/// <summary>
@@ -855,10 +686,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opPartitaIVA", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opPartitaIVA(operatorCode, partitaIVA);
-			return result;
+			return ocx.opPartitaIVA(operatorCode, partitaIVA);
 		}
 		
 		public virtual short opCodFiscale(short operatorCode, string codiceFiscale)
@@ -867,10 +695,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opCodFiscale", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opCodFiscale(operatorCode, codiceFiscale);
-			return result;
+			return ocx.opCodFiscale(operatorCode, codiceFiscale);
 		}
 		
 		/// <summary>
@@ -883,10 +708,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opMsgVisoreCortesia", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opMsgVisoreCortesia(operatorCode, text, 0, 0);
-			return result;
+			return ocx.opMsgVisoreCortesia(operatorCode, text, 0, 0);
 		}
 		
 		/// <summary>
@@ -898,10 +720,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opMsgVisoreCortesia", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opMsgVisoreCortesia(operatorCode, text, displayType, cursorPosition);
-			return result;
+			return ocx.opMsgVisoreCortesia(operatorCode, text, displayType, cursorPosition);
 		}
 		
 		/// <summary>
@@ -914,10 +733,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opProgConf", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opProgConf(confIdx, confValue);
-			return result;
+			return ocx.opProgConf(confIdx, confValue);
 		}
 		
 		/// <summary>
@@ -930,10 +746,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("opProgPLUTable", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.opProgPLUTable(codPLU, description20, price1, price2, price3, departmentCode, barcode);
-			return result;
+			return ocx.opProgPLUTable(codPLU, description20, price1, price2, price3, departmentCode, barcode);
 		}
 		
 		/// <summary>
@@ -946,10 +759,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("SetPluExt", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.SetPluExt(codPLUExt, ean13, description20, price, departmentCode, catNumber);
-			return result;
+			return ocx.SetPluExt(codPLUExt, ean13, description20, price, departmentCode, catNumber);
 		}
 		
 		public virtual short EditPluPriceExt(short codPLUExt, string ean13, decimal price)
@@ -958,10 +768,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("EditPluPriceExt", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.EditPluPriceExt(codPLUExt, ean13, price);
-			return result;
+			return ocx.EditPluPriceExt(codPLUExt, ean13, price);
 		}
 		
 		/// <summary>
@@ -974,10 +781,7 @@ namespace AxMelreRa
 			{
 				throw new AxHost.InvalidActiveXStateException("ErasePluExt", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			short result;
-			
-			result = ocx.ErasePluExt(codPLUExt, ean13);
-			return result;
+			return ocx.ErasePluExt(codPLUExt, ean13);
 		}
 		
 		
@@ -1052,8 +856,8 @@ namespace AxMelreRa
 		{
 			// When the checked delegate is null, no handler runs and e keeps the values the
 			// control sent, which are then written back unchanged.
-			if (a != null)
-				a(sender, e);
+			if (fpErrorHandlers != null)
+				fpErrorHandlers(sender, e);
 		}
 	}
 

@@ -10,9 +10,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progCAAECertificateURL", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result;
-            result = this.ocx.progCAAECertificateURL(cAAECertificateURL);
-            return result;
+            return this.ocx.progCAAECertificateURL(cAAECertificateURL);
         }
         
         public virtual object readCAAECertificateURL()
@@ -21,9 +19,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readCAAECertificateURL", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result;
-            result = this.ocx.readCAAECertificateURL();
-            return result;
+            return this.ocx.readCAAECertificateURL();
         }
         
         public virtual object downloadCAAECertificate(short password)
@@ -32,9 +28,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("downloadCAAECertificate", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object result;
-            result = this.ocx.downloadCAAECertificate(password);
-            return result;
+            return this.ocx.downloadCAAECertificate(password);
         }
         
         public virtual short progAutoZReportEmissionTime(bool autoZReportEnabled, bool printX01FinancialReport, short timeHH, short timeMM)
@@ -43,9 +37,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("progAutoZReportEmissionTime", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.progAutoZReportEmissionTime(autoZReportEnabled, printX01FinancialReport, timeHH, timeMM);
-            return result;
+            return this.ocx.progAutoZReportEmissionTime(autoZReportEnabled, printX01FinancialReport, timeHH, timeMM);
         }
         
         public virtual short readAutoZReportEmissionTime()
@@ -54,9 +46,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readAutoZReportEmissionTime", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.readAutoZReportEmissionTime();
-            return result;
+            return this.ocx.readAutoZReportEmissionTime();
         }
         
         public virtual short archiveRejectedFiles()
@@ -65,9 +55,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("archiveRejectedFiles", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.archiveRejectedFiles();
-            return result;
+            return this.ocx.archiveRejectedFiles();
         }
         
         public virtual short readZReportTaxAuthorityReply(short zReportNumber)
@@ -76,9 +64,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("readZReportTaxAuthorityReply", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.readZReportTaxAuthorityReply(zReportNumber);
-            return result;
+            return this.ocx.readZReportTaxAuthorityReply(zReportNumber);
         }
         
         public virtual short SetPaperCutMode(short operatorCode, short paperCutMode)
@@ -87,9 +73,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetPaperCutMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetPaperCutMode(operatorCode, paperCutMode);
-            return result;
+            return this.ocx.SetPaperCutMode(operatorCode, paperCutMode);
         }
         
         public virtual short PrintRecTotalVoid(short operatorCode, string description32, decimal amount, global::MelreRa.enumPAYMENT_TYPE paymentType, short paymentIndex, global::MelreRa.enum_EPS_DISPLAY_ALIGNMENT textAlignment)
@@ -98,9 +82,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintRecTotalVoid", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintRecTotalVoid(operatorCode, description32, amount, paymentType, paymentIndex, textAlignment);
-            return result;
+            return this.ocx.PrintRecTotalVoid(operatorCode, description32, amount, paymentType, paymentIndex, textAlignment);
         }
         
         public virtual short DirectIO(string inputString)
@@ -109,9 +91,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DirectIO", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.DirectIO(inputString);
-            return result;
+            return this.ocx.DirectIO(inputString);
         }
         
         public virtual short DisplayText(short operatorCode, string text)
@@ -120,9 +100,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisplayText", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.DisplayText(operatorCode, text, ((short)(0)), ((short)(0)));
-            return result;
+            return this.ocx.DisplayText(operatorCode, text, ((short)(0)), ((short)(0)));
         }
         
         public virtual short DisplayText(short operatorCode, string text, short displayType, short cursorPosition)
@@ -131,9 +109,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisplayText", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.DisplayText(operatorCode, text, displayType, cursorPosition);
-            return result;
+            return this.ocx.DisplayText(operatorCode, text, displayType, cursorPosition);
         }
         
         public virtual short EJStatus(short operatorCode)
@@ -142,9 +118,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EJStatus", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.EJStatus(operatorCode);
-            return result;
+            return this.ocx.EJStatus(operatorCode);
         }
         
         public virtual short Get_PrintEJData(short operatorCode, global::MelreRa.enumTipologiaRichiestaDGFE operationType, global::MelreRa.enumTipologiaScontrinoDGFE receiptType, short dDStart, short mMStart, short yYYYStart, short dDEnd, short mMEnd, short yYYYEnd, bool firstRead)
@@ -153,9 +127,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Get_PrintEJData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.Get_PrintEJData(operatorCode, operationType, receiptType, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, firstRead);
-            return result;
+            return this.ocx.Get_PrintEJData(operatorCode, operationType, receiptType, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, firstRead);
         }
         
         public virtual short Get_PrintEJDataByNumbers(short operatorCode, global::MelreRa.enumTipologiaRichiestaDGFE operationType, global::MelreRa.enumTipologiaScontrinoDGFE receiptType, short dDStart, short mMStart, short yYYYStart, short startNumber, short endNumber, bool firstRead)
@@ -164,9 +136,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Get_PrintEJDataByNumbers", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.Get_PrintEJDataByNumbers(operatorCode, operationType, receiptType, dDStart, mMStart, yYYYStart, startNumber, endNumber, firstRead);
-            return result;
+            return this.ocx.Get_PrintEJDataByNumbers(operatorCode, operationType, receiptType, dDStart, mMStart, yYYYStart, startNumber, endNumber, firstRead);
         }
         
         public virtual short EJFormat(short operatorCode)
@@ -175,9 +145,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EJFormat", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.EJFormat(operatorCode);
-            return result;
+            return this.ocx.EJFormat(operatorCode);
         }
         
         public virtual short EJFormatSizeSelection(short operatorCode, short sizeSelection)
@@ -186,9 +154,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EJFormatSizeSelection", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.EJFormatSizeSelection(operatorCode, sizeSelection);
-            return result;
+            return this.ocx.EJFormatSizeSelection(operatorCode, sizeSelection);
         }
         
         public virtual short OpenDrawer(short operatorCode)
@@ -197,9 +163,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("OpenDrawer", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.OpenDrawer(operatorCode);
-            return result;
+            return this.ocx.OpenDrawer(operatorCode);
         }
         
         public virtual short DisableKeyboard(short operatorCode)
@@ -208,9 +172,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("DisableKeyboard", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.DisableKeyboard(operatorCode);
-            return result;
+            return this.ocx.DisableKeyboard(operatorCode);
         }
         
         public virtual short EnableKeyboard(short operatorCode)
@@ -219,9 +181,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("EnableKeyboard", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.EnableKeyboard(operatorCode);
-            return result;
+            return this.ocx.EnableKeyboard(operatorCode);
         }
         
         public virtual short GetDailyData(short index)
@@ -230,9 +190,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetDailyData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetDailyData(index, ((short)(0)));
-            return result;
+            return this.ocx.GetDailyData(index, ((short)(0)));
         }
         
         public virtual short GetDailyData(short index, short number)
@@ -241,9 +199,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetDailyData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetDailyData(index, number);
-            return result;
+            return this.ocx.GetDailyData(index, number);
         }
         
         public virtual short GetData(global::MelreRa.enumEPS_PERIODO period, short index)
@@ -252,9 +208,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetData(period, index, ((short)(0)));
-            return result;
+            return this.ocx.GetData(period, index, ((short)(0)));
         }
         
         public virtual short GetData(global::MelreRa.enumEPS_PERIODO period, short index, short number)
@@ -263,9 +217,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetData(period, index, number);
-            return result;
+            return this.ocx.GetData(period, index, number);
         }
         
         public virtual short GetHistoricData(short index)
@@ -274,9 +226,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetHistoricData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetHistoricData(index, ((short)(0)));
-            return result;
+            return this.ocx.GetHistoricData(index, ((short)(0)));
         }
         
         public virtual short GetHistoricData(short index, short number)
@@ -285,9 +235,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetHistoricData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetHistoricData(index, number);
-            return result;
+            return this.ocx.GetHistoricData(index, number);
         }
         
         public virtual short ReadGrandTotal()
@@ -296,9 +244,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ReadGrandTotal", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.ReadGrandTotal();
-            return result;
+            return this.ocx.ReadGrandTotal();
         }
         
         public virtual short ReadGranTotal()
@@ -307,9 +253,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ReadGranTotal", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.ReadGranTotal();
-            return result;
+            return this.ocx.ReadGranTotal();
         }
         
         public virtual short PrintXReport(short operatorCode)
@@ -318,9 +262,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintXReport", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintXReport(operatorCode);
-            return result;
+            return this.ocx.PrintXReport(operatorCode);
         }
         
         public virtual short PrintZReport(short operatorCode)
@@ -329,9 +271,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintZReport", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintZReport(operatorCode);
-            return result;
+            return this.ocx.PrintZReport(operatorCode);
         }
         
         public virtual short PrintZReport_FinancialData(short operatorCode)
@@ -340,9 +280,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintZReport_FinancialData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintZReport_FinancialData(operatorCode);
-            return result;
+            return this.ocx.PrintZReport_FinancialData(operatorCode);
         }
         
         public virtual short PrintFMReportByNumber(short operatorCode, short zRepStart, short zRepEnd)
@@ -351,9 +289,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintFMReportByNumber", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintFMReportByNumber(operatorCode, zRepStart, zRepEnd);
-            return result;
+            return this.ocx.PrintFMReportByNumber(operatorCode, zRepStart, zRepEnd);
         }
         
         public virtual short PrintFMReportByDate(short operatorCode, short dDStart, short mMStart, short yYYYStart, short dDEnd, short mMEnd, short yYYYEnd)
@@ -362,9 +298,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintFMReportByDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintFMReportByDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
-            return result;
+            return this.ocx.PrintFMReportByDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
         }
         
         public virtual short PrintFMReportSummingByDate(short operatorCode, short dDStart, short mMStart, short yYYYStart, short dDEnd, short mMEnd, short yYYYEnd)
@@ -373,9 +307,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintFMReportSummingByDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintFMReportSummingByDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
-            return result;
+            return this.ocx.PrintFMReportSummingByDate(operatorCode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd);
         }
         
         public virtual short PrintFMReportAll(short operatorCode)
@@ -384,9 +316,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintFMReportAll", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintFMReportAll(operatorCode);
-            return result;
+            return this.ocx.PrintFMReportAll(operatorCode);
         }
         
         public virtual short SetHeaderLine(short headerRowIndex, string rowText)
@@ -395,9 +325,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetHeaderLine", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetHeaderLine(headerRowIndex, rowText);
-            return result;
+            return this.ocx.SetHeaderLine(headerRowIndex, rowText);
         }
         
         public virtual short GetHeaderLine(short headerRowIndex)
@@ -406,9 +334,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetHeaderLine", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetHeaderLine(headerRowIndex);
-            return result;
+            return this.ocx.GetHeaderLine(headerRowIndex);
         }
         
         public virtual short SetOperatorParameters(short operatorCode, string description20, short codOprSegr, float percentage)
@@ -417,9 +343,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetOperatorParameters", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetOperatorParameters(operatorCode, description20, codOprSegr, percentage);
-            return result;
+            return this.ocx.SetOperatorParameters(operatorCode, description20, codOprSegr, percentage);
         }
         
         public virtual short ReadOperatorParameters(short operatorCode)
@@ -428,9 +352,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ReadOperatorParameters", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.ReadOperatorParameters(operatorCode);
-            return result;
+            return this.ocx.ReadOperatorParameters(operatorCode);
         }
         
         public virtual short SetPS2Key(short pS2Key, short pS2Function)
@@ -439,9 +361,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetPS2Key", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetPS2Key(pS2Key, pS2Function);
-            return result;
+            return this.ocx.SetPS2Key(pS2Key, pS2Function);
         }
         
         public virtual short ReadPS2Key(short pS2Key)
@@ -450,9 +370,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ReadPS2Key", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.ReadPS2Key(pS2Key);
-            return result;
+            return this.ocx.ReadPS2Key(pS2Key);
         }
         
         public virtual short GetForeignCurrency(short currencyCode)
@@ -461,9 +379,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetForeignCurrency", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetForeignCurrency(currencyCode);
-            return result;
+            return this.ocx.GetForeignCurrency(currencyCode);
         }
         
         public virtual short SetForeignCurrency(short currencyCode, string currencyDescription, double currencyChangeRate, string spare)
@@ -472,9 +388,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetForeignCurrency", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetForeignCurrency(currencyCode, currencyDescription, currencyChangeRate, spare);
-            return result;
+            return this.ocx.SetForeignCurrency(currencyCode, currencyDescription, currencyChangeRate, spare);
         }
         
         public virtual short SetFiscalManufacturingSerialNumber(short operatorCode, string serialNumber, string printerModel)
@@ -483,9 +397,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetFiscalManufacturingSerialNumber", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetFiscalManufacturingSerialNumber(operatorCode, serialNumber, printerModel);
-            return result;
+            return this.ocx.SetFiscalManufacturingSerialNumber(operatorCode, serialNumber, printerModel);
         }
         
         public virtual short SetSerialNumber_Greece(short operatorCode, string serialNumber, string productionYear)
@@ -494,9 +406,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetSerialNumber_Greece", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetSerialNumber_Greece(operatorCode, serialNumber, productionYear);
-            return result;
+            return this.ocx.SetSerialNumber_Greece(operatorCode, serialNumber, productionYear);
         }
         
         public virtual short GetFiscalManufacturingSerialNumber(short operatorCode)
@@ -505,9 +415,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetFiscalManufacturingSerialNumber", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetFiscalManufacturingSerialNumber(operatorCode);
-            return result;
+            return this.ocx.GetFiscalManufacturingSerialNumber(operatorCode);
         }
         
         public virtual short PrinterFiscalization(short operatorCode, short password)
@@ -516,9 +424,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrinterFiscalization", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrinterFiscalization(operatorCode, password);
-            return result;
+            return this.ocx.PrinterFiscalization(operatorCode, password);
         }
         
         public virtual short SetFiscalSerialNumber(short operatorCode, string fiscalSerialNumber, string printerModel, string areaID, string spare)
@@ -527,9 +433,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetFiscalSerialNumber", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetFiscalSerialNumber(operatorCode, fiscalSerialNumber, printerModel, areaID, spare);
-            return result;
+            return this.ocx.SetFiscalSerialNumber(operatorCode, fiscalSerialNumber, printerModel, areaID, spare);
         }
         
         public virtual short GetFiscalSerialNumber(short operatorCode)
@@ -538,9 +442,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetFiscalSerialNumber", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetFiscalSerialNumber(operatorCode);
-            return result;
+            return this.ocx.GetFiscalSerialNumber(operatorCode);
         }
         
         public virtual short Get_PrintReport(short operatorCode, global::MelreRa.enum_EPS_REPORT operationType, short reportType, short dataIndex, string spare, bool firstRead)
@@ -549,9 +451,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Get_PrintReport", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.Get_PrintReport(operatorCode, operationType, reportType, dataIndex, spare, firstRead);
-            return result;
+            return this.ocx.Get_PrintReport(operatorCode, operationType, reportType, dataIndex, spare, firstRead);
         }
         
         public virtual short Get_PrintFMReport(short operatorCode, global::MelreRa.enum_EPS_FM_REPORT operationType, short reportAmountType, short accessFmMode, short dDStart, short mMStart, short yYYYStart, short dDEnd, short mMEnd, short yYYYEnd, short zRepStart, short zRepEnd, bool firstRead)
@@ -560,9 +460,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Get_PrintFMReport", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.Get_PrintFMReport(operatorCode, operationType, reportAmountType, accessFmMode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, zRepStart, zRepEnd, firstRead);
-            return result;
+            return this.ocx.Get_PrintFMReport(operatorCode, operationType, reportAmountType, accessFmMode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, zRepStart, zRepEnd, firstRead);
         }
         
         public virtual short Get_PrintEJReport(short operatorCode, global::MelreRa.enum_EPS_DGFE_REPORT operationType, short documentType, short accessDataMode, short dDStart, short mMStart, short yYYYStart, short dDEnd, short mMEnd, short yYYYEnd, short zRepStart, short zRepEnd, short ticketStart, short ticketEnd, short timeHHStart, short timeMMStart, short timeSSStart, short timeHHEnd, short timeMMEnd, short timeSSEnd, bool firstRead)
@@ -571,9 +469,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Get_PrintEJReport", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.Get_PrintEJReport(operatorCode, operationType, documentType, accessDataMode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, zRepStart, zRepEnd, ticketStart, ticketEnd, timeHHStart, timeMMStart, timeSSStart, timeHHEnd, timeMMEnd, timeSSEnd, firstRead);
-            return result;
+            return this.ocx.Get_PrintEJReport(operatorCode, operationType, documentType, accessDataMode, dDStart, mMStart, yYYYStart, dDEnd, mMEnd, yYYYEnd, zRepStart, zRepEnd, ticketStart, ticketEnd, timeHHStart, timeMMStart, timeSSStart, timeHHEnd, timeMMEnd, timeSSEnd, firstRead);
         }
         
         public virtual short SetDate(short dateDD, short dateMM, short dateYYYY, short timeHH, short timeMM)
@@ -582,9 +478,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetDate(dateDD, dateMM, dateYYYY, timeHH, timeMM);
-            return result;
+            return this.ocx.SetDate(dateDD, dateMM, dateYYYY, timeHH, timeMM);
         }
         
         public virtual short GetDate()
@@ -593,9 +487,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetDate();
-            return result;
+            return this.ocx.GetDate();
         }
         
         public virtual short SetDepartment(short departmentCode, string description20, decimal price1, decimal price2, decimal price3, short singleItem, short vatCode, decimal priceLimit, short printoutGroup, short goodsTypologyCollection, string measureUnit)
@@ -604,9 +496,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetDepartment", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetDepartment(departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit);
-            return result;
+            return this.ocx.SetDepartment(departmentCode, description20, price1, price2, price3, singleItem, vatCode, priceLimit, printoutGroup, goodsTypologyCollection, measureUnit);
         }
         
         public virtual short GetDepartment(short departmentCode)
@@ -615,9 +505,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetDepartment", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetDepartment(departmentCode);
-            return result;
+            return this.ocx.GetDepartment(departmentCode);
         }
         
         public virtual short SetPLU(short codePLU, string description20, decimal price1, decimal price2, decimal price3, short departmentCode, string barcode)
@@ -626,9 +514,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetPLU", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetPLU(codePLU, description20, price1, price2, price3, departmentCode, barcode);
-            return result;
+            return this.ocx.SetPLU(codePLU, description20, price1, price2, price3, departmentCode, barcode);
         }
         
         public virtual short GetPLU(short codePLU)
@@ -637,9 +523,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetPLU", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetPLU(codePLU);
-            return result;
+            return this.ocx.GetPLU(codePLU);
         }
         
         public virtual short SetVatTable(short vatCode, float vatPercentage)
@@ -648,9 +532,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetVatTable", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetVatTable(vatCode, vatPercentage);
-            return result;
+            return this.ocx.SetVatTable(vatCode, vatPercentage);
         }
         
         public virtual short GetVatTable(short vatCode)
@@ -659,9 +541,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetVatTable", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetVatTable(vatCode);
-            return result;
+            return this.ocx.GetVatTable(vatCode);
         }
         
         public virtual short SetFlags(short flagIdx, short flagValue)
@@ -670,9 +550,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetFlags", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetFlags(flagIdx, flagValue);
-            return result;
+            return this.ocx.SetFlags(flagIdx, flagValue);
         }
         
         public virtual short GetFlags(short flagIdx)
@@ -681,9 +559,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetFlags", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetFlags(flagIdx);
-            return result;
+            return this.ocx.GetFlags(flagIdx);
         }
         
         public virtual short SetConfigurazion(short confIdx, short confValue)
@@ -692,9 +568,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetConfigurazion", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetConfigurazion(confIdx, confValue);
-            return result;
+            return this.ocx.SetConfigurazion(confIdx, confValue);
         }
         
         public virtual short SetConfiguration(short confIdx, short confValue)
@@ -703,9 +577,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetConfiguration(confIdx, confValue);
-            return result;
+            return this.ocx.SetConfiguration(confIdx, confValue);
         }
         
         public virtual short GetConfigurazion(short confIdx)
@@ -714,9 +586,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetConfigurazion", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetConfigurazion(confIdx);
-            return result;
+            return this.ocx.GetConfigurazion(confIdx);
         }
         
         public virtual short GetConfiguration(short confIdx)
@@ -725,9 +595,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetConfiguration", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetConfiguration(confIdx);
-            return result;
+            return this.ocx.GetConfiguration(confIdx);
         }
         
         public virtual short SetHeaderFont(short headerRowIndex, short rowFont)
@@ -736,9 +604,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetHeaderFont", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SetHeaderFont(headerRowIndex, rowFont);
-            return result;
+            return this.ocx.SetHeaderFont(headerRowIndex, rowFont);
         }
         
         public virtual short GetHeaderFont(short headerRowIndex)
@@ -747,9 +613,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetHeaderFont", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.GetHeaderFont(headerRowIndex);
-            return result;
+            return this.ocx.GetHeaderFont(headerRowIndex);
         }
         
         public virtual short PrintRecAdjustmentVoid(short operatorCode, string description32, decimal adjustmentAmount, short adjustmentKind, short departmentCode, global::MelreRa.enum_EPS_DISPLAY_ALIGNMENT textAlignment)
@@ -758,9 +622,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrintRecAdjustmentVoid", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.PrintRecAdjustmentVoid(operatorCode, description32, adjustmentAmount, adjustmentKind, departmentCode, textAlignment);
-            return result;
+            return this.ocx.PrintRecAdjustmentVoid(operatorCode, description32, adjustmentAmount, adjustmentKind, departmentCode, textAlignment);
         }
         
         public virtual short BeginDirectInvoice(short operatorCode, int invoiceNumber)
@@ -769,9 +631,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("BeginDirectInvoice", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.BeginDirectInvoice(operatorCode, invoiceNumber);
-            return result;
+            return this.ocx.BeginDirectInvoice(operatorCode, invoiceNumber);
         }
         
         public virtual short CheckAvailabilityScontrinoSicuro(short operatorCode, string phoneNumber)
@@ -780,9 +640,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CheckAvailabilityScontrinoSicuro", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.CheckAvailabilityScontrinoSicuro(operatorCode, phoneNumber);
-            return result;
+            return this.ocx.CheckAvailabilityScontrinoSicuro(operatorCode, phoneNumber);
         }
         
         public virtual short opReadStatoRT(short operatorCode)
@@ -791,9 +649,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("opReadStatoRT", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.opReadStatoRT(operatorCode);
-            return result;
+            return this.ocx.opReadStatoRT(operatorCode);
         }
         
         public virtual short checkAvailabilityReceiptImage(short operatorCode, string customerID)
@@ -802,9 +658,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("checkAvailabilityReceiptImage", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.checkAvailabilityReceiptImage(operatorCode, customerID);
-            return result;
+            return this.ocx.checkAvailabilityReceiptImage(operatorCode, customerID);
         }
         
         public virtual short SendScontrinoSicuro(short operatorCode, string phoneNumber)
@@ -813,9 +667,7 @@ namespace AxMelreRa
             {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SendScontrinoSicuro", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short result;
-            result = this.ocx.SendScontrinoSicuro(operatorCode, phoneNumber);
-            return result;
+            return this.ocx.SendScontrinoSicuro(operatorCode, phoneNumber);
         }
     }
 }

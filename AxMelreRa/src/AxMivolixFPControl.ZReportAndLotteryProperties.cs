@@ -7,7 +7,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035147)]
         public virtual short LastRTNumberOfArchivedRejectedFiles {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRTNumberOfArchivedRejectedFiles", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRTNumberOfArchivedRejectedFiles;
@@ -18,7 +18,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035146)]
         public virtual bool LastForcedPaperWidth58 {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastForcedPaperWidth58", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastForcedPaperWidth58;
@@ -29,7 +29,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035145)]
         public virtual string LastDocumentRefundVoidStatus {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastDocumentRefundVoidStatus", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastDocumentRefundVoidStatus;
@@ -40,7 +40,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035144)]
         public virtual bool LastAutoZReportEnabled {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastAutoZReportEnabled", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastAutoZReportEnabled;
@@ -51,7 +51,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035143)]
         public virtual bool LastPrintX01FinancialReport {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastPrintX01FinancialReport", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastPrintX01FinancialReport;
@@ -62,7 +62,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035142)]
         public virtual short LastLatestZReportNumber {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportNumber", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportNumber;
@@ -73,7 +73,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035141)]
         public virtual short LastLatestZReportDay {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportDay", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportDay;
@@ -84,7 +84,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035140)]
         public virtual short LastLatestZReportMonth {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportMonth", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportMonth;
@@ -95,7 +95,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035139)]
         public virtual short LastLatestZReportYear {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportYear", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportYear;
@@ -106,7 +106,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035138)]
         public virtual short LastLatestZReportHour {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportHour", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportHour;
@@ -117,7 +117,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035137)]
         public virtual short LastLatestZReportMin {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportMin", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportMin;
@@ -128,7 +128,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035136)]
         public virtual System.DateTime LastLatestZReportDate {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLatestZReportDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLatestZReportDate;
@@ -139,7 +139,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035135)]
         public virtual string LastZReportSearchResultCode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastZReportSearchResultCode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastZReportSearchResultCode;
@@ -150,7 +150,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035134)]
         public virtual System.DateTime LastZReportPrinterDate {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastZReportPrinterDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastZReportPrinterDate;
@@ -161,7 +161,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035133)]
         public virtual string LastZReportTaxAuthorityOperationID {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastZReportTaxAuthorityOperationID", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastZReportTaxAuthorityOperationID;
@@ -172,7 +172,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035132)]
         public virtual System.DateTime LastZReportTaxAuthorityReplyDate {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastZReportTaxAuthorityReplyDate", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastZReportTaxAuthorityReplyDate;
@@ -183,7 +183,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035131)]
         public virtual short LastNumIndexInterventionFunction {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumIndexInterventionFunction", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumIndexInterventionFunction;
@@ -194,7 +194,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035130)]
         public virtual short LastNumSequenceRecord {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumSequenceRecord", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumSequenceRecord;
@@ -205,7 +205,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035129)]
         public virtual bool LastInterventionOperationFlag {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastInterventionOperationFlag", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastInterventionOperationFlag;
@@ -216,7 +216,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035128)]
         public virtual string LastAuthorisedTechCF {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastAuthorisedTechCF", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastAuthorisedTechCF;
@@ -227,7 +227,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035127)]
         public virtual string LastLabTaxCode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastLabTaxCode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastLabTaxCode;
@@ -238,7 +238,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035126)]
         public virtual string LastRetailerTaxCode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRetailerTaxCode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRetailerTaxCode;
@@ -249,7 +249,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035125)]
         public virtual string LastTaxAuthorityServiceCode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastTaxAuthorityServiceCode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastTaxAuthorityServiceCode;
@@ -260,7 +260,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035124)]
         public virtual string LastInterventionDescription {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastInterventionDescription", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastInterventionDescription;
@@ -271,7 +271,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035123)]
         public virtual string LastCAAECertificateURL {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastCAAECertificateURL", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastCAAECertificateURL;
@@ -282,7 +282,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035329)]
         public virtual string LastRxCommandInDirectIoMode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRxCommandInDirectIoMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRxCommandInDirectIoMode;
@@ -293,7 +293,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035328)]
         public virtual string LastRxDataInDirectIoMode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRxDataInDirectIoMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRxDataInDirectIoMode;
@@ -304,7 +304,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035327)]
         public virtual string LastNotUsed {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNotUsed", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNotUsed;
@@ -315,7 +315,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035326)]
         public virtual string LastEFTPOSOutcome {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastEFTPOSOutcome", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastEFTPOSOutcome;
@@ -326,7 +326,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035325)]
         public virtual int LastDiskPartitionBytesUsed {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastDiskPartitionBytesUsed", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastDiskPartitionBytesUsed;
@@ -337,7 +337,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035324)]
         public virtual int LastDiskPartitionBytesFree {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastDiskPartitionBytesFree", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastDiskPartitionBytesFree;
@@ -348,7 +348,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035323)]
         public virtual int LastDiskPartitionINodesUsed {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastDiskPartitionINodesUsed", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastDiskPartitionINodesUsed;
@@ -359,7 +359,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035322)]
         public virtual int LastDiskPartitionINodesFree {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastDiskPartitionINodesFree", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastDiskPartitionINodesFree;
@@ -370,7 +370,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035321)]
         public virtual decimal LastGranTotaleDocDiReso {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastGranTotaleDocDiReso", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastGranTotaleDocDiReso;
@@ -381,7 +381,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035320)]
         public virtual decimal LastGranTotaleDocDiAnnullo {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastGranTotaleDocDiAnnullo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastGranTotaleDocDiAnnullo;
@@ -392,7 +392,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035319)]
         public virtual short LastWebServerSSLMode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastWebServerSSLMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastWebServerSSLMode;
@@ -403,7 +403,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035318)]
         public virtual short LastWebSocketMode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastWebSocketMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastWebSocketMode;
@@ -414,7 +414,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035317)]
         public virtual short LastFirmwareURLFileType {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastFirmwareURLFileType", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastFirmwareURLFileType;
@@ -425,7 +425,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035316)]
         public virtual string LastFirmwareURL {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastFirmwareURL", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastFirmwareURL;
@@ -436,7 +436,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035315)]
         public virtual string LastDepartmentOffsetMode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastDepartmentOffsetMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastDepartmentOffsetMode;
@@ -447,7 +447,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035314)]
         public virtual short LastPersonalisedOffsetMultiple {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastPersonalisedOffsetMultiple", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastPersonalisedOffsetMultiple;
@@ -458,7 +458,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035313)]
         public virtual short LastAutoZReportMode {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastAutoZReportMode", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastAutoZReportMode;
@@ -469,7 +469,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035700)]
         public virtual string LastTillId {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastTillId", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastTillId;
@@ -480,7 +480,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035699)]
         public virtual string LastRequestType {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRequestType", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRequestType;
@@ -491,7 +491,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035698)]
         public virtual short LastNumberOfCurrentLotteryFiles {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfCurrentLotteryFiles", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfCurrentLotteryFiles;
@@ -502,7 +502,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035697)]
         public virtual short LastNumberOfOldLotteryFiles {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfOldLotteryFiles", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfOldLotteryFiles;
@@ -513,7 +513,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035696)]
         public virtual short LastNumberOfRejectedLotteryFiles {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfRejectedLotteryFiles", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfRejectedLotteryFiles;
@@ -524,7 +524,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035695)]
         public virtual short LastNumberOfQueuedLotteryDocuments {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfQueuedLotteryDocuments", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfQueuedLotteryDocuments;
@@ -535,7 +535,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035694)]
         public virtual short LastNumberOfCurrentLotteryDocuments {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfCurrentLotteryDocuments", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfCurrentLotteryDocuments;
@@ -546,7 +546,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035693)]
         public virtual short LastNumberOfAcceptedLotteryDocuments {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfAcceptedLotteryDocuments", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfAcceptedLotteryDocuments;
@@ -557,7 +557,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035692)]
         public virtual short LastNumberOfRejectedLotteryDocuments {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastNumberOfRejectedLotteryDocuments", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastNumberOfRejectedLotteryDocuments;
@@ -568,13 +568,13 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035691)]
         public virtual string ExtendedGraphicLicense {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ExtendedGraphicLicense", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.ExtendedGraphicLicense;
             }
             set {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ExtendedGraphicLicense", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
                 this.ocx.ExtendedGraphicLicense = value;
@@ -585,7 +585,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035690)]
         public virtual short LastRTOutOfServiceCondition {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRTOutOfServiceCondition", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRTOutOfServiceCondition;
@@ -596,7 +596,7 @@ namespace AxMelreRa {
         [System.Runtime.InteropServices.DispIdAttribute(1745035689)]
         public virtual short LastRTRecoverCertificateCondition {
             get {
-                if ((object)(this.ocx) == null) {
+                if (this.ocx == null) {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LastRTRecoverCertificateCondition", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 return this.ocx.LastRTRecoverCertificateCondition;

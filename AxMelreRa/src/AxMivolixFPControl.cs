@@ -22,7 +22,7 @@ namespace AxMelreRa
 
 		private AxHost.ConnectionPointCookie cookie;
 
-		private __MivolixFPControl_FPErrorEventHandler a;
+		private __MivolixFPControl_FPErrorEventHandler fpErrorHandlers;
 
 		/// <summary>
 		/// The control's class id is in no file of the project; this GUID is a new one that stands
