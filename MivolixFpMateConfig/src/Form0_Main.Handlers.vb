@@ -440,7 +440,7 @@ Partial Public Class Form0_Main
         Try
             Me.Close()
         Catch ex As Exception
-            showRunTimeErrorMsgBox(ERROR_ExitButtom_Click, Err.Number, ex.Message)
+            showRunTimeErrorMsgBox(ERROR_ExitButton_Click, Err.Number, ex.Message)
         End Try
     End Sub
 

@@ -246,7 +246,7 @@ Partial Public Class Form0_Main
     Const ERROR_Form0_Main_Activate As Integer = 1001
     Const ERROR_Prn_Installed_CheckedChanged As Integer = 1002
     Const ERROR_ApplyButton_Click As Integer = 1008
-    Const ERROR_ExitButtom_Click As Integer = 1009
+    Const ERROR_ExitButton_Click As Integer = 1009
     Const ERROR_OkButton_Click As Integer = 1010
     Const ERROR_Write_XmlSettingFile As Integer = 1011
     Const ERROR_Read_XmlSettingFile As Integer = 1012
